@@ -1,0 +1,903 @@
+'''<summary>
+'''Represents a strongly typed in-memory cache of data.
+'''</summary>
+<Global.System.Serializable(),  _
+ Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ Global.System.ComponentModel.ToolboxItem(true),  _
+ Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
+ Global.System.Xml.Serialization.XmlRootAttribute("CalvaTorDataSet"),  _
+ Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet"),  _
+ Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+Partial Public Class CalvaTorDataSet
+    Inherits Global.System.Data.DataSet
+    
+    Private tableCustomersMain As CustomersMainDataTable
+    
+    Private tablerptInvoiceAllqerFwoL As rptInvoiceAllqerFwoLDataTable
+    
+    Private tableEmployeesMain As EmployeesMainDataTable
+    
+    Private tableItemsMain As ItemsMainDataTable
+    
+    Private tablerptSalesqerFwoL As rptSalesqerFwoLDataTable
+    
+    Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+        MyBase.New(info, context,false)
+        If (Me.IsBinarySerialized(info, context) = true) Then
+            Me.InitVars(false)
+            Dim schemaChangedHandler1 As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+            AddHandler Me.Tables.CollectionChanged, schemaChangedHandler1
+            AddHandler Me.Relations.CollectionChanged, schemaChangedHandler1
+            Return
+        End If
+        Dim strSchema As String = CType(info.GetValue("XmlSchema", GetType(String)),String)
+        If (Me.DetermineSchemaSerializationMode(info, context) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+            ds.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+            If (Not (ds.Tables("CustomersMain")) Is Nothing) Then
+                MyBase.Tables.Add(New CustomersMainDataTable(ds.Tables("CustomersMain")))
+            End If
+            If (Not (ds.Tables("rptInvoiceAllqerFwoL")) Is Nothing) Then
+                MyBase.Tables.Add(New rptInvoiceAllqerFwoLDataTable(ds.Tables("rptInvoiceAllqerFwoL")))
+            End If
+            If (Not (ds.Tables("EmployeesMain")) Is Nothing) Then
+                MyBase.Tables.Add(New EmployeesMainDataTable(ds.Tables("EmployeesMain")))
+            End If
+            If (Not (ds.Tables("ItemsMain")) Is Nothing) Then
+                MyBase.Tables.Add(New ItemsMainDataTable(ds.Tables("ItemsMain")))
+            End If
+            If (Not (ds.Tables("rptSalesqerFwoL")) Is Nothing) Then
+                MyBase.Tables.Add(New rptSalesqerFwoLDataTable(ds.Tables("rptSalesqerFwoL")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars
+        Else
+            Me.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+        End If
+        Me.GetSerializationData(info, context)
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler Me.Relations.CollectionChanged, schemaChangedHandler
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property CustomersMain() As CustomersMainDataTable
+        Get
+            Return Me.tableCustomersMain
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property rptInvoiceAllqerFwoL() As rptInvoiceAllqerFwoLDataTable
+        Get
+            Return Me.tablerptInvoiceAllqerFwoL
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property EmployeesMain() As EmployeesMainDataTable
+        Get
+            Return Me.tableEmployeesMain
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property ItemsMain() As ItemsMainDataTable
+        Get
+            Return Me.tableItemsMain
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property rptSalesqerFwoL() As rptSalesqerFwoLDataTable
+        Get
+            Return Me.tablerptSalesqerFwoL
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.BrowsableAttribute(true),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Visible)>  _
+    Public Overrides Property SchemaSerializationMode() As Global.System.Data.SchemaSerializationMode
+        Get
+            Return Me._schemaSerializationMode
+        End Get
+        Set
+            Me._schemaSerializationMode = value
+        End Set
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public Shadows ReadOnly Property Tables() As Global.System.Data.DataTableCollection
+        Get
+            Return MyBase.Tables
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public Shadows ReadOnly Property Relations() As Global.System.Data.DataRelationCollection
+        Get
+            Return MyBase.Relations
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Protected Overrides Sub InitializeDerivedDataSet()
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Public Overrides Function Clone() As Global.System.Data.DataSet
+        Dim cln As CalvaTorDataSet = CType(MyBase.Clone,CalvaTorDataSet)
+        cln.InitVars
+        cln.SchemaSerializationMode = Me.SchemaSerializationMode
+        Return cln
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Protected Overrides Function ShouldSerializeTables() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Protected Overrides Function ShouldSerializeRelations() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Protected Overrides Sub ReadXmlSerializable(ByVal reader As Global.System.Xml.XmlReader)
+        If (Me.DetermineSchemaSerializationMode(reader) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Me.Reset
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+            ds.ReadXml(reader)
+            If (Not (ds.Tables("CustomersMain")) Is Nothing) Then
+                MyBase.Tables.Add(New CustomersMainDataTable(ds.Tables("CustomersMain")))
+            End If
+            If (Not (ds.Tables("rptInvoiceAllqerFwoL")) Is Nothing) Then
+                MyBase.Tables.Add(New rptInvoiceAllqerFwoLDataTable(ds.Tables("rptInvoiceAllqerFwoL")))
+            End If
+            If (Not (ds.Tables("EmployeesMain")) Is Nothing) Then
+                MyBase.Tables.Add(New EmployeesMainDataTable(ds.Tables("EmployeesMain")))
+            End If
+            If (Not (ds.Tables("ItemsMain")) Is Nothing) Then
+                MyBase.Tables.Add(New ItemsMainDataTable(ds.Tables("ItemsMain")))
+            End If
+            If (Not (ds.Tables("rptSalesqerFwoL")) Is Nothing) Then
+                MyBase.Tables.Add(New rptSalesqerFwoLDataTable(ds.Tables("rptSalesqerFwoL")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars
+        Else
+            Me.ReadXml(reader)
+            Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
+        Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+        Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
+        stream.Position = 0
+        Return Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), Nothing)
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Friend Overloads Sub InitVars()
+        Me.InitVars(true)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
+        Me.tableCustomersMain = CType(MyBase.Tables("CustomersMain"),CustomersMainDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableCustomersMain) Is Nothing) Then
+                Me.tableCustomersMain.InitVars
+            End If
+        End If
+        Me.tablerptInvoiceAllqerFwoL = CType(MyBase.Tables("rptInvoiceAllqerFwoL"),rptInvoiceAllqerFwoLDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tablerptInvoiceAllqerFwoL) Is Nothing) Then
+                Me.tablerptInvoiceAllqerFwoL.InitVars
+            End If
+        End If
+        Me.tableEmployeesMain = CType(MyBase.Tables("EmployeesMain"),EmployeesMainDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableEmployeesMain) Is Nothing) Then
+                Me.tableEmployeesMain.InitVars
+            End If
+        End If
+        Me.tableItemsMain = CType(MyBase.Tables("ItemsMain"),ItemsMainDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableItemsMain) Is Nothing) Then
+                Me.tableItemsMain.InitVars
+            End If
+        End If
+        Me.tablerptSalesqerFwoL = CType(MyBase.Tables("rptSalesqerFwoL"),rptSalesqerFwoLDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tablerptSalesqerFwoL) Is Nothing) Then
+                Me.tablerptSalesqerFwoL.InitVars
+            End If
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Sub InitClass()
+        Me.DataSetName = "CalvaTorDataSet"
+        Me.Prefix = ""
+        Me.Namespace = "http://tempuri.org/CalvaTorDataSet.xsd"
+        Me.EnforceConstraints = true
+        Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+        Me.tableCustomersMain = New CustomersMainDataTable()
+        MyBase.Tables.Add(Me.tableCustomersMain)
+        Me.tablerptInvoiceAllqerFwoL = New rptInvoiceAllqerFwoLDataTable()
+        MyBase.Tables.Add(Me.tablerptInvoiceAllqerFwoL)
+        Me.tableEmployeesMain = New EmployeesMainDataTable()
+        MyBase.Tables.Add(Me.tableEmployeesMain)
+        Me.tableItemsMain = New ItemsMainDataTable()
+        MyBase.Tables.Add(Me.tableItemsMain)
+        Me.tablerptSalesqerFwoL = New rptSalesqerFwoLDataTable()
+        MyBase.Tables.Add(Me.tablerptSalesqerFwoL)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Function ShouldSerializeCustomersMain() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Function ShouldSerializerptInvoiceAllqerFwoL() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Function ShouldSerializeEmployeesMain() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Function ShouldSerializeItemsMain() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Function ShouldSerializerptSalesqerFwoL() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
+        If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
+            Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Public Shared Function GetTypedDataSetSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+        Dim ds As CalvaTorDataSet = New CalvaTorDataSet()
+        Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+        Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+        Dim any As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+        any.Namespace = ds.Namespace
+        sequence.Items.Add(any)
+        type.Particle = sequence
+        Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+        If xs.Contains(dsSchema.TargetNamespace) Then
+            Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+            Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+            Try 
+                Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                dsSchema.Write(s1)
+                Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                Do While schemas.MoveNext
+                    schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                    s2.SetLength(0)
+                    schema.Write(s2)
+                    If (s1.Length = s2.Length) Then
+                        s1.Position = 0
+                        s2.Position = 0
+                        
+                        Do While ((s1.Position <> s1.Length)  _
+                                    AndAlso (s1.ReadByte = s2.ReadByte))
+                            
+                            
+                        Loop
+                        If (s1.Position = s1.Length) Then
+                            Return type
+                        End If
+                    End If
+                    
+                Loop
+            Finally
+                If (Not (s1) Is Nothing) Then
+                    s1.Close
+                End If
+                If (Not (s2) Is Nothing) Then
+                    s2.Close
+                End If
+            End Try
+        End If
+        xs.Add(dsSchema)
+        Return type
+    End Function
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class CustomersMainDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        Private columnID As Global.System.Data.DataColumn
+        
+        Private columnOnlineCustID As Global.System.Data.DataColumn
+        
+        Private columnCompanyName As Global.System.Data.DataColumn
+        
+        Private columnFirstName As Global.System.Data.DataColumn
+        
+        Private columnLastName As Global.System.Data.DataColumn
+        
+        Private columnFullName As Global.System.Data.DataColumn
+        
+        Private columnCategory As Global.System.Data.DataColumn
+        
+        Private columnHomePhone As Global.System.Data.DataColumn
+        
+        Private columnWorkPhone As Global.System.Data.DataColumn
+        
+        Private columnCellPhone As Global.System.Data.DataColumn
+        
+        Private columnPager As Global.System.Data.DataColumn
+        
+        Private columnContactPhone As Global.System.Data.DataColumn
+        
+        Private columnStreet As Global.System.Data.DataColumn
+        
+        Private columnStreet2 As Global.System.Data.DataColumn
+        
+        Private columnStreet3 As Global.System.Data.DataColumn
+        
+        Private columnCity As Global.System.Data.DataColumn
+        
+        Private columnState As Global.System.Data.DataColumn
+        
+        Private columnPostalCode As Global.System.Data.DataColumn
+        
+        Private columnEmail As Global.System.Data.DataColumn
+        
+        Private columnFirstVisit As Global.System.Data.DataColumn
+        
+        Private columnBirthday As Global.System.Data.DataColumn
+        
+        Private columnAnniversary As Global.System.Data.DataColumn
+        
+        Private columnSpecialDay As Global.System.Data.DataColumn
+        
+        Private columnPayments As Global.System.Data.DataColumn
+        
+        Private columnComments As Global.System.Data.DataColumn
+        
+        Private columnCityStateZip As Global.System.Data.DataColumn
+        
+        Private columnReferredBy As Global.System.Data.DataColumn
+        
+        Private columnTaxID As Global.System.Data.DataColumn
+        
+        Private columnPartsMarkup As Global.System.Data.DataColumn
+        
+        Private columnLaborRate As Global.System.Data.DataColumn
+        
+        Private columnStatus As Global.System.Data.DataColumn
+        
+        Private columnTaxExempt As Global.System.Data.DataColumn
+        
+        Private columnWebsite As Global.System.Data.DataColumn
+        
+        Private columnAccountNumber As Global.System.Data.DataColumn
+        
+        Private columnBillName As Global.System.Data.DataColumn
+        
+        Private columnBillStreet As Global.System.Data.DataColumn
+        
+        Private columnBillCity As Global.System.Data.DataColumn
+        
+        Private columnBillState As Global.System.Data.DataColumn
+        
+        Private columnBillPostalCode As Global.System.Data.DataColumn
+        
+        Private columnBillChargeLimit As Global.System.Data.DataColumn
+        
+        Private columnBillAttention As Global.System.Data.DataColumn
+        
+        Private columnBillTerms As Global.System.Data.DataColumn
+        
+        Private columnTaxExemptID As Global.System.Data.DataColumn
+        
+        Private columnTerms As Global.System.Data.DataColumn
+        
+        Private columnEnableOnlineLogin As Global.System.Data.DataColumn
+        
+        Private columnLID As Global.System.Data.DataColumn
+        
+        Private columnPassword As Global.System.Data.DataColumn
+        
+        Private columnLastLogin As Global.System.Data.DataColumn
+        
+        Private columnPreferredEmployeeID As Global.System.Data.DataColumn
+        
+        Private columnPartsDiscount As Global.System.Data.DataColumn
+        
+        Private columnLaborDiscount As Global.System.Data.DataColumn
+        
+        Private columnOtherDiscount As Global.System.Data.DataColumn
+        
+        Private columnImageName As Global.System.Data.DataColumn
+        
+        Private columnGender As Global.System.Data.DataColumn
+        
+        Private columnEnableApptMessage As Global.System.Data.DataColumn
+        
+        Private columnApptMessage As Global.System.Data.DataColumn
+        
+        Private columnLoyaltyPoints As Global.System.Data.DataColumn
+        
+        Private columnAppID As Global.System.Data.DataColumn
+        
+        Private columnUpload As Global.System.Data.DataColumn
+        
+        Private columnUploaded As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "CustomersMain"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property OnlineCustIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOnlineCustID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CompanyNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCompanyName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property FirstNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFirstName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LastNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLastName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property FullNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFullName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CategoryColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCategory
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property HomePhoneColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHomePhone
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property WorkPhoneColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnWorkPhone
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CellPhoneColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCellPhone
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PagerColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPager
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ContactPhoneColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnContactPhone
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property StreetColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStreet
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Street2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStreet2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Street3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStreet3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CityColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCity
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property StateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnState
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PostalCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPostalCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property EmailColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEmail
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property FirstVisitColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFirstVisit
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property BirthdayColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBirthday
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property AnniversaryColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAnniversary
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SpecialDayColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSpecialDay
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PaymentsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPayments
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CommentsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnComments
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CityStateZipColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCityStateZip
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ReferredByColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnReferredBy
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TaxIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTaxID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PartsMarkupColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPartsMarkup
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LaborRateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLaborRate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property StatusColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStatus
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TaxExemptColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTaxExempt
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property WebsiteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnWebsite
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property AccountNumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAccountNumber
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property BillNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBillName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property BillStreetColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBillStreet
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property BillCityColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBillCity
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property BillStateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBillState
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property BillPostalCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBillPostalCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property BillChargeLimitColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBillChargeLimit
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property BillAttentionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBillAttention
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property BillTermsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBillTerms
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TaxExemptIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTaxExemptID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TermsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTerms
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property EnableOnlineLoginColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEnableOnlineLogin
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PasswordColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPassword
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LastLoginColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLastLogin
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PreferredEmployeeIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPreferredEmployeeID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PartsDiscountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPartsDiscount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LaborDiscountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLaborDiscount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property OtherDiscountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOtherDiscount
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+        Public Event CustomersMainRowChanging As CustomersMainRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+        Public Event CustomersMainRowChanged As CustomersMainRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+        Public Event CustomersMainRowDeleting As CustomersMainRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+        Public Event CustomersMainRowDeleted As CustomersMainRowChangeEventHandler
+        
+    End Class
+    
+End Class
