@@ -32,11 +32,13 @@ Partial Class frmMain
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ReportsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.CustomerListToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.TechnicianListToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.VehicleMakesAndModelsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.EULAToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SoftwareActivationToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.timBusinessName = New System.Windows.Forms.Timer(Me.components)
         Me.tim5Minute = New System.Windows.Forms.Timer(Me.components)
         Me.timSoftwareExpired = New System.Windows.Forms.Timer(Me.components)
@@ -153,7 +155,7 @@ Partial Class frmMain
         '
         'ReportsToolStripMenuItem
         '
-        Me.ReportsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CustomerListToolStripMenuItem})
+        Me.ReportsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CustomerListToolStripMenuItem, Me.TechnicianListToolStripMenuItem})
         Me.ReportsToolStripMenuItem.Name = "ReportsToolStripMenuItem"
         Me.ReportsToolStripMenuItem.Size = New System.Drawing.Size(59, 20)
         Me.ReportsToolStripMenuItem.Text = "&Reports"
@@ -163,6 +165,12 @@ Partial Class frmMain
         Me.CustomerListToolStripMenuItem.Name = "CustomerListToolStripMenuItem"
         Me.CustomerListToolStripMenuItem.Size = New System.Drawing.Size(147, 22)
         Me.CustomerListToolStripMenuItem.Text = "&Customer List"
+        '
+        'TechnicianListToolStripMenuItem
+        '
+        Me.TechnicianListToolStripMenuItem.Name = "TechnicianListToolStripMenuItem"
+        Me.TechnicianListToolStripMenuItem.Size = New System.Drawing.Size(147, 22)
+        Me.TechnicianListToolStripMenuItem.Text = "&Technician List"
         '
         'ToolsToolStripMenuItem
         '
@@ -179,7 +187,7 @@ Partial Class frmMain
         '
         'HelpToolStripMenuItem
         '
-        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EULAToolStripMenuItem, Me.AboutToolStripMenuItem})
+        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EULAToolStripMenuItem, Me.SoftwareActivationToolStripMenuItem, Me.AboutToolStripMenuItem})
         Me.HelpToolStripMenuItem.Name = "HelpToolStripMenuItem"
         Me.HelpToolStripMenuItem.Size = New System.Drawing.Size(44, 20)
         Me.HelpToolStripMenuItem.Text = "&Help"
@@ -195,6 +203,12 @@ Partial Class frmMain
         Me.AboutToolStripMenuItem.Name = "AboutToolStripMenuItem"
         Me.AboutToolStripMenuItem.Size = New System.Drawing.Size(107, 22)
         Me.AboutToolStripMenuItem.Text = "&About"
+        '
+        'SoftwareActivationToolStripMenuItem
+        '
+        Me.SoftwareActivationToolStripMenuItem.Name = "SoftwareActivationToolStripMenuItem"
+        Me.SoftwareActivationToolStripMenuItem.Size = New System.Drawing.Size(174, 22)
+        Me.SoftwareActivationToolStripMenuItem.Text = "&Software Activation"
         '
         'timBusinessName
         '
@@ -265,5 +279,7 @@ Partial Class frmMain
     Friend WithEvents EULAToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
     Friend WithEvents btnSmartAutoShop As System.Windows.Forms.Button
+    Friend WithEvents TechnicianListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SoftwareActivationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
 End Class

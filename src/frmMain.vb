@@ -110,6 +110,7 @@ Public Class frmMain
     ''' The dialog is modal, so loading continues only after it closes.
     ''' </summary>
     Private Sub CheckIfTrial()
+        modUtils.CheckIfTrial()
         strAppType = GetSettings2("LD2")
         strAppType = Dcrypt(strAppType)
         If strAppType = "trial" Then
@@ -193,7 +194,7 @@ Public Class frmMain
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
     End Sub
 
-    Private Sub SoftwareActivationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SoftwareActivationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SoftwareActivationToolStripMenuItem.Click
         frmToolsSoftwareActivation.ShowDialog()
     End Sub
 
@@ -242,7 +243,7 @@ Public Class frmMain
         frmRptReportOptions.ShowDialog()
     End Sub
 
-    Private Sub TechnicianListToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TechnicianListToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TechnicianListToolStripMenuItem.Click
         frmRptEmployeeList.ShowDialog()
     End Sub
 
@@ -323,16 +324,22 @@ Public Class frmMain
         strPublicLoginID = "qerFwoL"
         Me.CancelButton = Me.btnExit
         LoadPublicVars()
+        If booPublicFirstRun Then frmToolsVehiclesCreateVehicles.ShowDialog()
         CheckIfTrial()
+        CheckLicenseCompliance()
         GetMultiUserAndSoftwareType()
         SetupCaption()
+        ValidateLogin()
         booExitFirstRun = False
+        ' The admin login is tracked by AdminLoggedIn, not by LiveLogins rows (see LogOut).
+        If strPublicLoginID <> "admin" Then LogIn()
         ' Stale rows are cleared before duplicates are counted so that a row left by a crashed
         ' session on this machine is not taken for a second login. Rows from other machines are
         ' aged out only by those machines' own checks.
         CheckLoginPingTime()
         CheckDuplicatedLogin()
         PingLiveLogins()
+        SetupTimers()
 
     End Sub
 
@@ -547,18 +554,33 @@ Public Class frmMain
     ''' Each temp table is dropped before it is created and filled, in that order.
     ''' </summary>
     Sub OrderTempTableRoutines()
-        PublicDropTable("tmpOrderServiceNames")
-        CreateServiceNameTempTable()
-        PopulateServiceNameTempTable()
+        PublicDropTable("tmpOrderLaborNames")
+        CreateLaborNameTempTable()
+        PopulateLaborNameTempTable()
         PublicDropTable("tmpOrderPartNames")
         CreatePartNameTempTable()
         PopulatePartNameTempTable()
     End Sub
 
-    Private Sub CreateServiceNameTempTable()
+    Private Sub CreateLaborNameTempTable()
+        CreateNameTempTable("CREATE TABLE tmpOrderLaborNames (LaborName TEXT, Category TEXT, SubCategory TEXT)")
     End Sub
 
     Private Sub CreatePartNameTempTable()
+        CreateNameTempTable("CREATE TABLE tmpOrderPartNames (PartName TEXT, Category TEXT, SubCategory TEXT)")
+    End Sub
+
+    Private Sub CreateNameTempTable(ByVal strCreateTable As String)
+        Try
+            Dim con As New OleDbConnection(strPublicConnectionString)
+            con.Open()
+            Dim cmd As New OleDbCommand(strCreateTable, con)
+            cmd.ExecuteNonQuery()
+            con.Close()
+        Catch ex As Exception
+            strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod.Name
+            LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
+        End Try
     End Sub
 
     Private Sub PopulateServiceNameTempTable()

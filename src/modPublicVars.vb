@@ -43,6 +43,6 @@ Module modPublicVars
     Public strPublicAppName, strPublicRptInvoiceCalledFrom, strPublicDrasaNiaConnectionString, strPublicError As String
     Public strPublicDataSource, strPublicDataUserID, strPublicDataPassword As String ' These three variables are to be used to make 
     ' a dynamic connection string as well as to be used to create a new report
-    Public strPublicAppInitials As String
+    Public strPublicAppInitials As String = "Ai"
     Public strPublicLogFileLocation As String
 End Module

@@ -716,7 +716,21 @@ Module modUtils
         frmToolsErrorSendEmailMain.ShowDialog()
     End Sub
 
+    ''' <summary>
+    ''' Makes a new data file by running the schema script Ai.sql, which ships beside the program.
+    ''' Returns True when the script ran.
+    ''' </summary>
     Public Function CreateAccessDatabase(ByVal DatabaseFullPath As String) As Boolean
+        Try
+            Dim ThisConnection As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & DatabaseFullPath & ";")
+            ThisConnection.Open()
+            Dim ThisCommand As New OleDb.OleDbCommand(GetFileContents(IO.Path.Combine(Application.StartupPath, "Ai.sql")), ThisConnection)
+            ThisCommand.ExecuteNonQuery()
+            ThisConnection.Close()
+            CreateAccessDatabase = True
+        Catch ex As Exception
+            LogError("modUtils: CreateAccessDatabase: " & ex.Message & " ")
+        End Try
     End Function
 
     Public Function CheckInternetConnection() As Boolean
@@ -961,6 +975,13 @@ Module modUtils
             Dim strErr As String = strPublicProcedureName & ": " & Ex.Message & " "
             MsgBox(strErr)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Makes the log file that WriteLogFileEntry appends to, when it is not there yet.
+    ''' </summary>
+    Public Sub CreateLogFile()
+        If Not IO.File.Exists("CalvaTorLog.log") Then IO.File.Create("CalvaTorLog.log").Close()
     End Sub
 
     Private Sub FileCopy(ByVal FromDirectoryPath As String, ByVal ToDirectoryPath As String)
