@@ -1,7 +1,7 @@
 -- The program's data file: every table and column that its SQL and typed datasets use, and the
 -- rows it needs to start. CreateAccessDatabase runs this script when the start finds no Ai.mdb.
--- Types are Jet's: COUNTER keys, TEXT, INTEGER (Long), DOUBLE, CURRENCY, YESNO and DATETIME.
-PRAGMA journal_mode=WAL;
+-- Keys are SQLite's autoincrement integers; the other types are Jet's: TEXT, INTEGER (Long), DOUBLE,
+-- CURRENCY, YESNO and DATETIME.
 
 -- Settings. Settings2Ai holds the licence values and SettingsMain the login values in the
 -- program's own encoding (modNcryptDcrypt.Ncrypt, which is SQLite's hex of the text).

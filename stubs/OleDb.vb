@@ -1,7 +1,8 @@
 ' Stand-in for Jet/Access through System.Data.OleDb, which Mono does not implement.
 ' It is compiled into the program, so these types win over System.Data's, and it hands every
 ' call on to SQLite through Mono.Data.Sqlite: the Jet connection string's Data Source names the
-' SQLite file. Only the members that the program calls are here.
+' SQLite file, opened in WAL mode so that, as with Jet, a reader left open does not block writes.
+' Only the members that the program calls are here.
 Imports Mono.Data.Sqlite
 
 Namespace Global.System.Data.OleDb
@@ -23,7 +24,7 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         Public Sub Open()
-            Sqlite = New SqliteConnection("Data Source=" & strDataSource & ";Version=3;Default Timeout=30")
+            Sqlite = New SqliteConnection("Data Source=" & strDataSource & ";Version=3;Default Timeout=30;Journal Mode=Wal")
             Sqlite.Open()
         End Sub
 

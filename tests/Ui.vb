@@ -12,10 +12,13 @@ Imports Auto_Shop_Invoicer.My
 Module Ui
     Public ReadOnly Messages As New List(Of String)
     Public DataFolder As String
-    Private ReadOnly Steps As New Queue(Of Action(Of Form))
+    Private Steps As New Queue(Of Action(Of Form))
     Private ReadOnly Handled As New HashSet(Of Form)
+    Private ReadOnly Waiting As New HashSet(Of Form)
     Private ReadOnly Work As New Concurrent.BlockingCollection(Of Action)
     Private WithEvents Watcher As Windows.Forms.Timer
+    Private Running As Boolean
+    Private Failure As Runtime.ExceptionServices.ExceptionDispatchInfo
 
     Sub New()
         Dim thread As New Thread(Sub()
@@ -24,6 +27,8 @@ Module Ui
                                          item()
                                      Next
                                  End Sub)
+        ' End in the program calls Environment.Exit(0), which would end the run as if it passed.
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() If Running Then Environment.FailFast("The program's End ended the test run.")
         thread.SetApartmentState(ApartmentState.STA)
         thread.IsBackground = True
         thread.Start()
@@ -37,10 +42,11 @@ Module Ui
 
     ''' <summary>
     ''' Runs a test body on the UI thread as a fresh program would, then disposes every window.
+    ''' What the body or a step throws fails the test.
     ''' </summary>
     Sub Run(ByVal body As Action)
-        Dim failure As Runtime.ExceptionServices.ExceptionDispatchInfo = Nothing
         Dim done As New ManualResetEventSlim
+        Failure = Nothing
         Work.Add(Sub()
                      Try
                          For Each field In GetType(modPublicVars).GetFields().Where(Function(f) f.FieldType Is GetType(Boolean))
@@ -48,18 +54,22 @@ Module Ui
                          Next
                          Messages.Clear()
                          Steps.Clear()
+                         Running = True
                          body()
                      Catch ex As Exception
-                         failure = Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex)
+                         If Failure Is Nothing Then Failure = Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex)
                      Finally
+                         Running = False
                          For Each window In Application.OpenForms.Cast(Of Form).ToList()
                              window.Dispose()
                          Next
+                         ' Lets Mono take the windows off the screen.
+                         Application.DoEvents()
                          done.Set()
                      End Try
                  End Sub)
         If Not done.Wait(TimeSpan.FromMinutes(3)) Then Throw New TimeoutException("The UI thread did not finish the test.")
-        If failure IsNot Nothing Then failure.Throw()
+        If Failure IsNot Nothing Then Failure.Throw()
     End Sub
 
     ''' <summary>
@@ -73,8 +83,12 @@ Module Ui
 
     Private Sub Watcher_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Watcher.Tick
         Handled.RemoveWhere(Function(f) f.IsDisposed OrElse Not f.Visible)
+        Waiting.RemoveWhere(Function(f) f.IsDisposed OrElse Not f.Visible)
         For Each window In Application.OpenForms.Cast(Of Form).ToList()
             If Not window.Visible OrElse Not window.Modal OrElse Handled.Contains(window) Then Continue For
+            ' A window is handled on the tick after it showed, so one that closes itself as it
+            ' loads is left alone.
+            If Waiting.Add(window) Then Continue For
             Handled.Add(window)
             Dim text = GetType(MessageBox).GetNestedType("MessageBoxForm", Reflection.BindingFlags.NonPublic)
             If window.GetType() Is text Then
@@ -83,7 +97,15 @@ Module Ui
             ElseIf Steps.Count > 0 Then
                 Dim action = Steps.Dequeue()
                 ' Run after this tick, so that a window the step opens is watched too.
-                window.BeginInvoke(Sub() action(window))
+                window.BeginInvoke(Sub()
+                                       Try
+                                           action(window)
+                                           ' A window the step closed may open again before the next tick.
+                                           If Not window.Visible Then Handled.Remove(window)
+                                       Catch ex As Exception
+                                           If Failure Is Nothing Then Failure = Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex)
+                                       End Try
+                                   End Sub)
             Else
                 Messages.Add("Closed " & window.Name)
                 window.Close()
@@ -104,11 +126,23 @@ Module Ui
     End Sub
 
     ''' <summary>
-    ''' Starts the program from its splash on a new data folder, where the splash makes Ai.mdb, and
-    ''' waits for the main window; a trial install's notice is continued. With seed SQL, the
-    ''' database is made first by the program's own CreateAccessDatabase and the SQL run on it.
+    ''' Starts the program from its splash on a new data folder (see NewDataFolder) and waits for
+    ''' the main window. A trial install's notice comes first and is continued; the steps queued
+    ''' before, for the dialogs of the start, follow it.
     ''' </summary>
     Sub Start(Optional ByVal seed As String = Nothing, Optional ByVal trial As Boolean = True)
+        NewDataFolder(seed)
+        If trial Then Steps = New Queue(Of Action(Of Form))(New Action(Of Form)() {Sub(f) CType(f, frmToolsFreeware).btnContinue.PerformClick()}.Concat(Steps))
+        Forms.frmToolsSplash.Show()
+        WaitFor(Function() Forms.frmMain.Visible)
+        Assert.Empty(Steps)
+    End Sub
+
+    ''' <summary>
+    ''' Points the settings at a new data folder, where the splash makes Ai.mdb. With seed SQL, the
+    ''' database is made first by the program's own CreateAccessDatabase and the SQL run on it.
+    ''' </summary>
+    Sub NewDataFolder(Optional ByVal seed As String = Nothing)
         DataFolder = IO.Path.Combine(IO.Path.GetTempPath(), "asi-" & Guid.NewGuid().ToString("N"))
         IO.Directory.CreateDirectory(DataFolder)
         MySettings.Default.PathToData = DataFolder
@@ -116,10 +150,6 @@ Module Ui
             modUtils.CreateAccessDatabase(IO.Path.Combine(DataFolder, "Ai.mdb"))
             Sql(seed)
         End If
-        If trial Then OnNext(Sub(f) CType(f, frmToolsFreeware).btnContinue.PerformClick())
-        Forms.frmToolsSplash.Show()
-        WaitFor(Function() Forms.frmMain.Visible)
-        Assert.Empty(Steps)
     End Sub
 
     ''' <summary>
@@ -127,7 +157,7 @@ Module Ui
     ''' </summary>
     Function Sql(ByVal text As String) As List(Of Object)
         Sql = New List(Of Object)
-        Using connection As New SqliteConnection("Data Source=" & IO.Path.Combine(DataFolder, "Ai.mdb"))
+        Using connection As New SqliteConnection("Data Source=" & IO.Path.Combine(DataFolder, "Ai.mdb") & ";Journal Mode=Wal")
             connection.Open()
             Using command As New SqliteCommand(text, connection)
                 Using reader = command.ExecuteReader()
