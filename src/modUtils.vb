@@ -689,20 +689,23 @@ Module modUtils
 
 
     ''' <summary>
-    ''' Process.Start hands the string to the shell, which opens it with the default handler. Any
-    ''' failure shows the same generic message.
+    ''' Hands the address to the desktop's opener, xdg-open (Mono's own Process.Start(URL) finds it
+    ''' but does not run it). A missing opener shows the same generic message.
     ''' </summary>
     Public Sub DisplayURL(ByVal URL As String)
         Try
-            System.Diagnostics.Process.Start(URL)
+            System.Diagnostics.Process.Start("xdg-open", """" & URL & """")
         Catch
             MsgBox("Cannot find website requested.", vbInformation)
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Hands the file that ships beside the program to the desktop's opener, xdg-open.
+    ''' </summary>
     Public Sub RunExternalProgram(ByVal FileName As String)
         Try
-            System.Diagnostics.Process.Start(FileName)
+            System.Diagnostics.Process.Start("xdg-open", """" & IO.Path.Combine(Application.StartupPath, FileName) & """")
         Catch
             MsgBox("Cannot find file requested.", vbInformation)
         End Try
