@@ -32,7 +32,11 @@ Namespace Global.CrystalDecisions.Windows.Forms
         Public Property SelectionFormula As String
         Public Property ViewTimeSelectionFormula As String
 
+        ''' <summary>
+        ''' The top strip stands where Crystal's toolbar is: the report forms put their Close button there.
+        ''' </summary>
         Public Sub New()
+            Padding = New Padding(0, 45, 0, 0)
             Controls.Add(pnlPage)
         End Sub
 
