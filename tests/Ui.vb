@@ -75,6 +75,8 @@ Module Ui
         Handled.RemoveWhere(Function(f) f.IsDisposed OrElse Not f.Visible)
         For Each window In Application.OpenForms.Cast(Of Form).ToList()
             If Not window.Visible OrElse Not window.Modal OrElse Handled.Contains(window) Then Continue For
+            ' A dialog that closed itself while loading (frmToolsVehiclesCreateVehicles) can still be visible here.
+            If CBool(GetType(Form).GetField("closing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(window)) Then Continue For
             Handled.Add(window)
             Dim text = GetType(MessageBox).GetNestedType("MessageBoxForm", Reflection.BindingFlags.NonPublic)
             If window.GetType() Is text Then
