@@ -14,7 +14,7 @@ Public Class ToolsTests
     Public Sub MakesAndModelsListIsFullAndKeepsAnAddedAndARemovedModel()
         Run(Sub()
                 Start()
-                Dim makes = Sql("select count(DISTINCT Make) from VehiclesMakesModels where AppID = '1'")(0)
+                Dim makes = CInt(Sql("select count(DISTINCT Make) from VehiclesMakesModels where AppID = '1'")(0))
                 Dim makesShown As Integer
                 Dim acura, acuraAgain As List(Of String)
                 OnNext(Sub(f)
@@ -40,7 +40,7 @@ Public Class ToolsTests
                 WaitFor(Function() Date.Now > closedAt.AddMilliseconds(300))
                 Forms.frmMain.VehicleMakesAndModelsToolStripMenuItem.PerformClick()
                 Assert.True(makes > 40)
-                Assert.Equal(makes, CLng(makesShown))
+                Assert.Equal(makes, makesShown)
                 Assert.Contains("Legend", acura)
                 Assert.DoesNotContain("TSX", acura)
                 Assert.Contains("TSX", acuraAgain)
