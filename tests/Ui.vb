@@ -14,7 +14,6 @@ Module Ui
     Public DataFolder As String
     Private Steps As New Queue(Of Action(Of Form))
     Private ReadOnly Handled As New HashSet(Of Form)
-    Private ReadOnly Waiting As New HashSet(Of Form)
     Private ReadOnly Work As New Concurrent.BlockingCollection(Of Action)
     Private WithEvents Watcher As Windows.Forms.Timer
     Private Running As Boolean
@@ -83,12 +82,10 @@ Module Ui
 
     Private Sub Watcher_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Watcher.Tick
         Handled.RemoveWhere(Function(f) f.IsDisposed OrElse Not f.Visible)
-        Waiting.RemoveWhere(Function(f) f.IsDisposed OrElse Not f.Visible)
         For Each window In Application.OpenForms.Cast(Of Form).ToList()
             If Not window.Visible OrElse Not window.Modal OrElse Handled.Contains(window) Then Continue For
-            ' A window is handled on the tick after it showed, so one that closes itself as it
-            ' loads is left alone.
-            If Waiting.Add(window) Then Continue For
+            ' A dialog that closed itself while loading (frmToolsVehiclesCreateVehicles) can still be visible here.
+            If CBool(GetType(Form).GetField("closing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(window)) Then Continue For
             Handled.Add(window)
             Dim text = GetType(MessageBox).GetNestedType("MessageBoxForm", Reflection.BindingFlags.NonPublic)
             If window.GetType() Is text Then
