@@ -738,7 +738,7 @@ Public Class frmMain
     ''' first SettingsMain row is read; with no row, the tax and rounding globals keep their earlier
     ''' values.
     ''' </summary>
-    Private Sub LoadPublicVars()
+    Sub LoadPublicVars()
         'Sets global variables for the application.
         strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod.Name
         strPublicAppID = "1"

@@ -162,7 +162,7 @@ Public Class frmSettingsFooters
     ''' </summary>
     Private Sub ReadData()
         strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod.Name
-        If frmSettingsMain.strFooterType = "Estimate" Then
+        If frmSettingsMain.strFooterType = "estimate" Then
             Try
                 ' These locals hide the class fields of the same names inside this block.
                 Dim cmd As OleDb.OleDbCommand
@@ -188,7 +188,7 @@ Public Class frmSettingsFooters
             Catch ex As Exception
                 LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
             End Try
-        ElseIf frmSettingsMain.strFooterType = "repair Order" Then
+        ElseIf frmSettingsMain.strFooterType = "repair order" Then
             Try
                 Dim cmd As OleDb.OleDbCommand
                 Dim cn As New OleDb.OleDbConnection
@@ -210,7 +210,7 @@ Public Class frmSettingsFooters
             Catch ex As Exception
                 LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
             End Try
-        ElseIf frmSettingsMain.strFooterType = "Repair Order 2" Then
+        ElseIf frmSettingsMain.strFooterType = "repair order 2" Then
             Try
                 Dim cmd As OleDb.OleDbCommand
                 Dim cn As New OleDb.OleDbConnection
@@ -254,7 +254,7 @@ Public Class frmSettingsFooters
             Catch ex As Exception
                 LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
             End Try
-        ElseIf frmSettingsMain.strFooterType = "Pay Receipt" Then
+        ElseIf frmSettingsMain.strFooterType = "pay receipt" Then
             Try
                 Dim cmd As OleDb.OleDbCommand
                 Dim cn As New OleDb.OleDbConnection
