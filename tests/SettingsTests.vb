@@ -58,10 +58,20 @@ Public Class SettingsTests
                 OnNext(Sub(f)
                            Dim settings = CType(f, frmSettingsMain)
                            shown = settings.txtTax1Rate.Text & " " & settings.txtTax2Rate.Text & " " & settings.chkSecondTaxApplyOnFirstTax.Checked
+                           ' A change closed without saving is not shown again.
+                           settings.txtTax1Rate.Text = "0.09"
                            settings.btnClose.PerformClick()
                        End Sub)
                 Forms.frmMain.btnSettings.PerformClick()
                 Assert.Equal(CStr(0.05) & " " & CStr(0.08) & " True", shown)
+                LetTheHarnessSeeItClosed()
+                OnNext(Sub(f)
+                           shown = CType(f, frmSettingsMain).txtTax1Rate.Text
+                           CType(f, frmSettingsMain).btnClose.PerformClick()
+                       End Sub)
+                Forms.frmMain.btnSettings.PerformClick()
+                Assert.Equal(CStr(0.05), shown)
+                Assert.Equal(5.0, CDbl(modUtils.GetTax1(100)))
                 Assert.Empty(Messages)
             End Sub)
     End Sub
