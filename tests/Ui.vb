@@ -74,7 +74,7 @@ Module Ui
     Private Sub Watcher_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Watcher.Tick
         Handled.RemoveWhere(Function(f) f.IsDisposed OrElse Not f.Visible)
         For Each window In Application.OpenForms.Cast(Of Form).ToList()
-            If Not window.Visible OrElse Not window.Modal OrElse Handled.Contains(window) Then Continue For
+            If Not window.Visible OrElse Not window.Modal OrElse CBool(GetType(Form).GetField("closing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(window)) OrElse Handled.Contains(window) Then Continue For
             Handled.Add(window)
             Dim text = GetType(MessageBox).GetNestedType("MessageBoxForm", Reflection.BindingFlags.NonPublic)
             If window.GetType() Is text Then
