@@ -26,9 +26,9 @@ Public Class frmToolsPictureAddEdit
             ' swallowed, leaving the box empty.
             If strPublicPictureAddEditCalledFrom = "frmCustomersAddEditVehicle" Then
                 Me.Text = "Vehicle Picture"
-                strImageName = frmCustomersMod.strImageName
+                strImageName = frmCustomersAddEditVehicle.strImageName
                 If Not strImageName = "" Then
-                    PictureBox1.Image = System.Drawing.Bitmap.FromFile(strImageName$)
+                    PictureBox1.Image = System.Drawing.Bitmap.FromFile(Path.Combine(My.Settings.PictureFolder, strImageName))
                 End If
             End If
         Catch ex As Exception
@@ -62,8 +62,8 @@ Public Class frmToolsPictureAddEdit
         End With
         Try
             ' For example, C:\Photos\car.jpg is copied to PictureFolder\car.jpg.
-            FileCopy(fullfile, My.Settings.PictureFolder & "\" & strImageName)
-            PictureBox1.Image = System.Drawing.Bitmap.FromFile(My.Settings.PictureFolder + "\" + strImageName$)
+            FileCopy(fullfile, Path.Combine(My.Settings.PictureFolder, strImageName))
+            PictureBox1.Image = System.Drawing.Bitmap.FromFile(Path.Combine(My.Settings.PictureFolder, strImageName))
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -92,7 +92,7 @@ Public Class frmToolsPictureAddEdit
             ' A blank name, as left by Remove, leaves the editor's picture unchanged.
             If Not Trim(strImageName) = "" Then
                 frmCustomersAddEditVehicle.strImageName = strImageName
-                frmCustomersAddEditVehicle.PictureBox1.Image = System.Drawing.Bitmap.FromFile(My.Settings.PictureFolder + "\" + strImageName$)
+                frmCustomersAddEditVehicle.PictureBox1.Image = System.Drawing.Bitmap.FromFile(Path.Combine(My.Settings.PictureFolder, strImageName))
                 frmCustomersAddEditVehicle.PictureBox1.Visible = True
             End If
 
