@@ -15,7 +15,7 @@ Public Class CustomersTests
     Private Const Makes As String = "insert into VehiclesMakesModels (Make, Model, AppID) values ('Ford', 'F-150', '1'), ('Honda', 'Accord', '1'), ('Honda', 'Civic', '1');"
 
     <Fact>
-    Public Sub TwoCustomersAddedOneEditedAndFound()
+    Public Sub TwoCustomersAddedOneEditedFoundAndDeleted()
         Dim found As New List(Of String)
         Run(Sub()
                 Start(Makes)
@@ -38,12 +38,15 @@ Public Class CustomersTests
                            main.txtFind.Text = "fleet"
                            main.btnFind.PerformClick()
                            found.AddRange(main.dgvCustomers.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("First Name").Value & " " & r.Cells("Cell Phone").Value)))
+                           main.btnDelete.PerformClick()
+                           found.Add(main.dgvCustomers.Rows.Count)
                            main.btnClose.PerformClick()
                        End Sub)
                 Forms.frmMain.btnCustomers.PerformClick()
-                Assert.Equal({"Stone Fleet", "Bob 555-0202"}, found)
-                Assert.Equal({"Ann Lee|ann@example.com|1", "Bob Stone||1"}, Sql("select FullName || '|' || Email || '|' || AppID from CustomersMain order by ID"))
-                Assert.Empty(Messages)
+                Assert.Equal({"Stone Fleet", "Bob 555-0202", "0"}, found)
+                ' Delete takes the shop's AppID off the row.
+                Assert.Equal({"Ann Lee|ann@example.com|1", "Bob Stone||"}, Sql("select FullName || '|' || Email || '|' || AppID from CustomersMain order by ID"))
+                Assert.Equal({"Delete Bob Stone?"}, Messages)
             End Sub)
     End Sub
 
