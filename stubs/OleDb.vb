@@ -23,7 +23,8 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         Public Sub Open()
-            Sqlite = New SqliteConnection("Data Source=" & strDataSource & ";Version=3;Default Timeout=30")
+            ' Mono.Data.Sqlite sets journal_mode=DELETE on each open unless told otherwise; WAL lets a reader stay open while others write, as Jet does.
+            Sqlite = New SqliteConnection("Data Source=" & strDataSource & ";Version=3;Default Timeout=30;Journal Mode=WAL")
             Sqlite.Open()
         End Sub
 

@@ -127,7 +127,7 @@ Module Ui
     ''' </summary>
     Function Sql(ByVal text As String) As List(Of Object)
         Sql = New List(Of Object)
-        Using connection As New SqliteConnection("Data Source=" & IO.Path.Combine(DataFolder, "Ai.mdb"))
+        Using connection As New SqliteConnection("Data Source=" & IO.Path.Combine(DataFolder, "Ai.mdb") & ";Journal Mode=WAL")
             connection.Open()
             Using command As New SqliteCommand(text, connection)
                 Using reader = command.ExecuteReader()
