@@ -43,8 +43,8 @@ Public Class frmOrdersPayInvoice
     ''' <summary>
     ''' Nothing is written unless the tendered amount covers the amount due. After that the
     ''' receivable, the sale with its items and the invoice with its items are written, and then the
-    ''' order is closed. Each step logs its own exceptions instead of rethrowing them, so a failed
-    ''' step does not stop the steps after it.
+    ''' order's deposits are applied and the order is closed. Each step logs its own exceptions
+    ''' instead of rethrowing them, so a failed step does not stop the steps after it.
     ''' </summary>
     Private Sub btnProcessPayment_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnProcessPayment.Click
         ValidateAmountTendered()
@@ -58,6 +58,7 @@ Public Class frmOrdersPayInvoice
         ' strCreditCardType fields that GetPaymentType sets.
         WriteSalesAndInvoiceData()
         PauseTime(1)
+        UpdateDeposits()
         CloseOrder()
 
         strDocumentPrintType = "invoice"
@@ -271,7 +272,7 @@ Public Class frmOrdersPayInvoice
             Dim cn As New OleDbConnection
             Dim cmd As OleDbCommand
             Dim dr As OleDbDataReader
-            Dim strSQL As String = "select Tax1Name, Tax2Name, BusinessName, Street, City, Phone, Fax, State, PostalCode from SettingsMain"
+            Dim strSQL As String = "select Tax1Name, Tax2Name, BusinessName, Street, City, Phone, Fax, State, PostalCode, EmailAddress, Website from SettingsMain"
             cn = New OleDbConnection(strPublicConnectionString)
             cn.Open()
             cmd = New OleDbCommand(strSQL, cn)
@@ -283,6 +284,8 @@ Public Class frmOrdersPayInvoice
                 strBusinessStreet = dr("Street")
                 strBusinessPhoneFax = dr("Phone") & " " & dr("Fax")
                 strBusinessCityStatePostalCode = dr("City") & ", " & dr("State") & " " & dr("PostalCode")
+                strBusinessEmailAddress = dr("EmailAddress")
+                strBusinessWebsite = dr("Website")
             End If
             dr.Close()
             cn.Close()
@@ -777,7 +780,7 @@ Public Class frmOrdersPayInvoice
             strSQL = strSQL & "?,"
             strSQL = strSQL & "?,"
             strSQL = strSQL & "?,"
-            ' The literal 0 takes no parameter, so the seven ? marks line up with the seven Add
+            ' The literal 0 takes no parameter, so the eight ? marks line up with the eight Add
             ' calls below.
             strSQL = strSQL & "0" & ","
             strSQL = strSQL & "?,"
@@ -897,6 +900,10 @@ Public Class frmOrdersPayInvoice
             strPaymentType = "Other"
             strCreditCardType = "None"
         End If
+        ' The amount due is paid in full one way, so it goes to that way's column of SalesMain.
+        dblCashAmount = IIf(strPaymentType = "Cash", CDbl(txtAmountDue.Text), 0)
+        dblCheckAmount = IIf(strPaymentType = "Check", CDbl(txtAmountDue.Text), 0)
+        dblCreditCardAmount = IIf(strPaymentType = "Credit", CDbl(txtAmountDue.Text), 0)
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
