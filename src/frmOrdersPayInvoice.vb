@@ -158,9 +158,10 @@ Public Class frmOrdersPayInvoice
         Dim dblAmountPaid, dblPaymentAmount As Double
 
         ' AmountPaid is tendered minus change. Example: 60.00 - 7.63 = 52.37, which equals the
-        ' amount due whenever the tendered amount covers it.
+        ' amount due whenever the tendered amount covers it. CDbl reads the thousands separator
+        ' that FormatNumber writes ("1,200.00"), where Val stops at it.
         dblPaymentAmount = Math.Round(Val(txtAmountDue.Text), 2) - Math.Round(Val(txtAmountTendered.Text), intPublicRoundingDecimalPlaces)
-        dblAmountPaid = Val(txtAmountTendered.Text) - Val(txtChangeDue.Text)
+        dblAmountPaid = CDbl(txtAmountTendered.Text) - CDbl(txtChangeDue.Text)
         Try
             cn = New OleDbConnection(strPublicConnectionString)
             cn.Open()

@@ -118,17 +118,19 @@ Public Class InvoicesTests
                            seen.AddRange(order.cboItemName.Items.Cast(Of String))
                            order.radPart.Checked = True
                            seen.AddRange(order.cboItemName.Items.Cast(Of String))
-                           AddLine(order.radLabor, "Oil change", "1", "50")
+                           AddLine(order.radLabor, "Oil change", "10", "100")
                            order.btnPayInvoice.PerformClick()
                            seen.Add(order.lblOrderStatus.Text)
                            order.btnClose.PerformClick()
                        End Sub,
-                       Pay("56.00", "radVisa"),
+                       Pay("1120", "radVisa"),
                        Print(shown))
                 Forms.frmMain.btnInvoices.PerformClick()
                 Assert.Equal({"Open Order", "0", "0.00", "Oil change", "Wiper blades", "Closed Order"}, seen)
-                Assert.Equal({"Ann Lee #2 56", "Oil change 50"}, shown)
-                Assert.Equal({"Cash|None|0|22.4", "Credit|Visa|56|0"}, Sql("select PaymentType || '|' || CreditCardType || '|' || CreditCardAmount || '|' || CashAmount from SalesMain order by ID"))
+                Assert.Equal({"Ann Lee #2 1120", "Oil change 1000"}, shown)
+                Assert.Equal({"Cash|None|0|22.4", "Credit|Visa|1120|0"}, Sql("select PaymentType || '|' || CreditCardType || '|' || CreditCardAmount || '|' || CashAmount from SalesMain order by ID"))
+                ' The pay form shows amounts of 1000 and more with a thousands separator.
+                Assert.Equal({"22.4|22.4", "1120|1120"}, Sql("select AmountOwed || '|' || AmountPaid from ReceivablesMain order by ID"))
                 Assert.Equal({"1|1", "2|1"}, Sql("select OrderNumber || '|' || Closed from OrdersMain order by ID"))
             End Sub)
     End Sub
