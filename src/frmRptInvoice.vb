@@ -1,4 +1,3 @@
-Imports CrystalDecisions.CrystalReports.Engine
 Imports System.Data.OleDb
 
 ''' <summary>
