@@ -43,8 +43,8 @@ Public Class frmOrdersPayInvoice
     ''' <summary>
     ''' Nothing is written unless the tendered amount covers the amount due. After that the
     ''' receivable, the sale with its items and the invoice with its items are written, and then the
-    ''' order is closed. Each step logs its own exceptions instead of rethrowing them, so a failed
-    ''' step does not stop the steps after it.
+    ''' order's deposits are applied and the order is closed. Each step logs its own exceptions
+    ''' instead of rethrowing them, so a failed step does not stop the steps after it.
     ''' </summary>
     Private Sub btnProcessPayment_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnProcessPayment.Click
         ValidateAmountTendered()
@@ -58,6 +58,7 @@ Public Class frmOrdersPayInvoice
         ' strCreditCardType fields that GetPaymentType sets.
         WriteSalesAndInvoiceData()
         PauseTime(1)
+        UpdateDeposits()
         CloseOrder()
 
         strDocumentPrintType = "invoice"
@@ -157,9 +158,10 @@ Public Class frmOrdersPayInvoice
         Dim dblAmountPaid, dblPaymentAmount As Double
 
         ' AmountPaid is tendered minus change. Example: 60.00 - 7.63 = 52.37, which equals the
-        ' amount due whenever the tendered amount covers it.
+        ' amount due whenever the tendered amount covers it. CDbl reads the thousands separator
+        ' that FormatNumber writes ("1,200.00"), where Val stops at it.
         dblPaymentAmount = Math.Round(Val(txtAmountDue.Text), 2) - Math.Round(Val(txtAmountTendered.Text), intPublicRoundingDecimalPlaces)
-        dblAmountPaid = Val(txtAmountTendered.Text) - Val(txtChangeDue.Text)
+        dblAmountPaid = CDbl(txtAmountTendered.Text) - CDbl(txtChangeDue.Text)
         Try
             cn = New OleDbConnection(strPublicConnectionString)
             cn.Open()
@@ -271,7 +273,7 @@ Public Class frmOrdersPayInvoice
             Dim cn As New OleDbConnection
             Dim cmd As OleDbCommand
             Dim dr As OleDbDataReader
-            Dim strSQL As String = "select Tax1Name, Tax2Name, BusinessName, Street, City, Phone, Fax, State, PostalCode from SettingsMain"
+            Dim strSQL As String = "select Tax1Name, Tax2Name, BusinessName, Street, City, Phone, Fax, State, PostalCode, EmailAddress, Website from SettingsMain"
             cn = New OleDbConnection(strPublicConnectionString)
             cn.Open()
             cmd = New OleDbCommand(strSQL, cn)
@@ -283,6 +285,8 @@ Public Class frmOrdersPayInvoice
                 strBusinessStreet = dr("Street")
                 strBusinessPhoneFax = dr("Phone") & " " & dr("Fax")
                 strBusinessCityStatePostalCode = dr("City") & ", " & dr("State") & " " & dr("PostalCode")
+                strBusinessEmailAddress = dr("EmailAddress")
+                strBusinessWebsite = dr("Website")
             End If
             dr.Close()
             cn.Close()
@@ -777,7 +781,7 @@ Public Class frmOrdersPayInvoice
             strSQL = strSQL & "?,"
             strSQL = strSQL & "?,"
             strSQL = strSQL & "?,"
-            ' The literal 0 takes no parameter, so the seven ? marks line up with the seven Add
+            ' The literal 0 takes no parameter, so the eight ? marks line up with the eight Add
             ' calls below.
             strSQL = strSQL & "0" & ","
             strSQL = strSQL & "?,"
@@ -897,6 +901,10 @@ Public Class frmOrdersPayInvoice
             strPaymentType = "Other"
             strCreditCardType = "None"
         End If
+        ' The amount due is paid in full one way, so it goes to that way's column of SalesMain.
+        dblCashAmount = IIf(strPaymentType = "Cash", CDbl(txtAmountDue.Text), 0)
+        dblCheckAmount = IIf(strPaymentType = "Check", CDbl(txtAmountDue.Text), 0)
+        dblCreditCardAmount = IIf(strPaymentType = "Credit", CDbl(txtAmountDue.Text), 0)
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
