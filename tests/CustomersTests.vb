@@ -23,10 +23,8 @@ Public Class CustomersTests
                            Dim main = CType(f, frmCustomersMain)
                            OnNext(Sub(m) Fill(CType(m, frmCustomersMod), "Ann", "Lee", "", "ann@example.com"))
                            main.btnAdd.PerformClick()
-                           Settle()
                            OnNext(Sub(m) Fill(CType(m, frmCustomersMod), "Bob", "Stone", "Stone Fleet", ""))
                            main.btnAdd.PerformClick()
-                           Settle()
                            main.dgvCustomers.CurrentCell = main.dgvCustomers.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("Last Name").Value = "Stone").Cells(1)
                            OnNext(Sub(m)
                                       Dim edit = CType(m, frmCustomersMod)
@@ -80,7 +78,6 @@ Public Class CustomersTests
                                                  vehicle.btnSaveAndClose.PerformClick()
                                              End Sub)
                                       customer.btnAddVehicle.PerformClick()
-                                      Settle()
                                       OnNext(Sub(v)
                                                  shownAgain = CType(v, frmCustomersAddEditVehicle).PictureBox1.Image IsNot Nothing
                                                  OnNext(Sub(p)
@@ -127,7 +124,6 @@ Public Class CustomersTests
                                           customer.txtFirstName.Text = "Ann"
                                           OnNext(Sub(e) Send(e, "No address", "Nobody reads this."))
                                           customer.btnEmail.PerformClick()
-                                          Settle()
                                           customer.txtEmail.Text = "ann@example.com"
                                           OnNext(Sub(e) Send(e, "Your car is ready", "Pick it up any time."))
                                           customer.btnEmail.PerformClick()
@@ -219,15 +215,6 @@ Public Class CustomersTests
         customer.btnSaveAndClose.PerformClick()
     End Sub
 
-    ''' <summary>
-    ''' Lets the harness see that a default form instance has closed, so that it hands the instance
-    ''' to the next step when it opens again.
-    ''' </summary>
-    Private Shared Sub Settle()
-        Dim until = Date.Now.AddMilliseconds(200)
-        WaitFor(Function() Date.Now > until)
-    End Sub
-
     Private Shared Sub Send(ByVal form As Form, ByVal subject As String, ByVal body As String)
         Dim email = CType(form, frmToolsSendSingleEmail)
         email.txtSubject.Text = subject
@@ -235,25 +222,6 @@ Public Class CustomersTests
         email.btnSendEmail.PerformClick()
         email.btnClose.PerformClick()
     End Sub
-
-    ''' <summary>
-    ''' Mono's file dialog is a form of its own: the path goes into its file name box and its Open
-    ''' button is pressed.
-    ''' </summary>
-    Private Shared Sub OpenFile(ByVal dialog As Form, ByVal path As String)
-        Dim controls = Descendants(dialog)
-        controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
-        controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
-    End Sub
-
-    Private Shared Function Descendants(ByVal parent As Control) As List(Of Control)
-        Dim all As New List(Of Control)
-        For Each child As Control In parent.Controls
-            all.Add(child)
-            all.AddRange(Descendants(child))
-        Next
-        Return all
-    End Function
 
     Private Shared Function TextOf(ByVal text As Text.StringBuilder) As String
         SyncLock text

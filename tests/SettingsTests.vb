@@ -7,37 +7,6 @@ Imports Auto_Shop_Invoicer.My
 ''' </summary>
 Public Class SettingsTests
 
-    ''' <summary>
-    ''' Every control of a window, its children's too: Mono's own dialogs have no names to go by.
-    ''' </summary>
-    Private Shared Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
-        Return parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(AllControls(c)))
-    End Function
-
-    ''' <summary>
-    ''' Presses the OK (or Open) button of one of Mono's folder or file dialogs.
-    ''' </summary>
-    Private Shared Sub PressOK(ByVal dialog As Form)
-        AllControls(dialog).OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "OK" OrElse b.Text.Replace("&", "") = "Open").PerformClick()
-    End Sub
-
-    ''' <summary>
-    ''' Types a file's whole path into the File name box of Mono's file dialog and presses Open.
-    ''' </summary>
-    Private Shared Sub OpenFile(ByVal dialog As Form, ByVal file As String)
-        AllControls(dialog).OfType(Of ComboBox).First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
-        PressOK(dialog)
-    End Sub
-
-    ''' <summary>
-    ''' Lets the harness see a dialog closed, so that the same window shown again goes to the next
-    ''' step.
-    ''' </summary>
-    Private Shared Sub LetTheHarnessSeeItClosed()
-        Dim until = Date.Now.AddMilliseconds(200)
-        WaitFor(Function() Date.Now > until)
-    End Sub
-
     <Fact>
     Public Sub TaxesSavedShowOnReopeningAndTaxTheNextInvoice()
         Run(Sub()
@@ -52,7 +21,6 @@ Public Class SettingsTests
                 Forms.frmMain.btnSettings.PerformClick()
                 Assert.Equal(5.0, CDbl(modUtils.GetTax1(100)))
                 Assert.Equal(8.4, CDbl(modUtils.GetTax2(100)))
-                LetTheHarnessSeeItClosed()
 
                 Dim shown As String = ""
                 OnNext(Sub(f)
@@ -64,7 +32,6 @@ Public Class SettingsTests
                        End Sub)
                 Forms.frmMain.btnSettings.PerformClick()
                 Assert.Equal(CStr(0.05) & " " & CStr(0.08) & " True", shown)
-                LetTheHarnessSeeItClosed()
                 OnNext(Sub(f)
                            shown = CType(f, frmSettingsMain).txtTax1Rate.Text
                            CType(f, frmSettingsMain).btnClose.PerformClick()
@@ -133,9 +100,7 @@ Public Class SettingsTests
                                           CType(g, frmSettingsFooters).btnClose.PerformClick()
                                       End Sub)
                                button.PerformClick()
-                               LetTheHarnessSeeItClosed()
                                button.PerformClick()
-                               LetTheHarnessSeeItClosed()
                            Next
                            settings.btnClose.PerformClick()
                        End Sub)

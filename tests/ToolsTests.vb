@@ -35,9 +35,6 @@ Public Class ToolsTests
                            frm.btnClose.PerformClick()
                        End Sub)
                 Forms.frmMain.VehicleMakesAndModelsToolStripMenuItem.PerformClick()
-                ' The harness hands a dialog on only once it has seen it closed.
-                Dim closedAt = Date.Now
-                WaitFor(Function() Date.Now > closedAt.AddMilliseconds(300))
                 Forms.frmMain.VehicleMakesAndModelsToolStripMenuItem.PerformClick()
                 Assert.True(makes > 40)
                 Assert.Equal(makes, makesShown)

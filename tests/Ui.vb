@@ -67,7 +67,10 @@ Module Ui
                          done.Set()
                      End Try
                  End Sub)
-        If Not done.Wait(TimeSpan.FromMinutes(3)) Then Throw New TimeoutException("The UI thread did not finish the test.")
+        If Not done.Wait(TimeSpan.FromMinutes(3)) Then
+            Running = False
+            Throw New TimeoutException("The UI thread did not finish the test.")
+        End If
         If Failure IsNot Nothing Then Failure.Throw()
     End Sub
 
@@ -87,6 +90,7 @@ Module Ui
             ' A dialog that closed itself while loading (frmToolsVehiclesCreateVehicles) can still be visible here.
             If CBool(GetType(Form).GetField("closing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(window)) Then Continue For
             Handled.Add(window)
+            AddHandler window.VisibleChanged, AddressOf Forget
             Dim text = GetType(MessageBox).GetNestedType("MessageBoxForm", Reflection.BindingFlags.NonPublic)
             If window.GetType() Is text Then
                 Messages.Add(CStr(text.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(window)))
@@ -97,8 +101,6 @@ Module Ui
                 window.BeginInvoke(Sub()
                                        Try
                                            action(window)
-                                           ' A window the step closed may open again before the next tick.
-                                           If Not window.Visible Then Handled.Remove(window)
                                        Catch ex As Exception
                                            If Failure Is Nothing Then Failure = Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex)
                                        End Try
@@ -108,6 +110,37 @@ Module Ui
                 window.Close()
             End If
         Next
+    End Sub
+
+    ''' <summary>
+    ''' A window that hides is handed on again when it shows again, even before the next tick.
+    ''' </summary>
+    Private Sub Forget(ByVal sender As Object, ByVal e As EventArgs)
+        If CType(sender, Form).Visible Then Exit Sub
+        Handled.Remove(CType(sender, Form))
+        RemoveHandler CType(sender, Form).VisibleChanged, AddressOf Forget
+    End Sub
+
+    ''' <summary>
+    ''' Every control of a window, its children's too: Mono's own dialogs have no names to go by.
+    ''' </summary>
+    Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(AllControls(c)))
+    End Function
+
+    ''' <summary>
+    ''' Presses the OK (or Open) button of one of Mono's folder or file dialogs.
+    ''' </summary>
+    Sub PressOK(ByVal dialog As Form)
+        AllControls(dialog).OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "OK" OrElse b.Text.Replace("&", "") = "Open").PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' Types a file's whole path into the File name box of Mono's file dialog and presses Open.
+    ''' </summary>
+    Sub OpenFile(ByVal dialog As Form, ByVal file As String)
+        AllControls(dialog).OfType(Of ComboBox).First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+        PressOK(dialog)
     End Sub
 
     ''' <summary>
