@@ -59,7 +59,9 @@ Module Ui
                          If Failure Is Nothing Then Failure = Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex)
                      Finally
                          Running = False
-                         For Each window In Application.OpenForms.Cast(Of Form).ToList()
+                         ' A dialog that closed is hidden, not open, and its default instance would
+                         ' be shown again with the last result it gave.
+                         For Each window In Application.OpenForms.Cast(Of Form).Concat(GetType(MyProject.MyForms).GetFields().Select(Function(f) TryCast(f.GetValue(Forms), Form)).Where(Function(f) f IsNot Nothing)).ToList()
                              window.Dispose()
                          Next
                          ' Lets Mono take the windows off the screen.
