@@ -35,7 +35,6 @@ Partial Class frmToolsLogin
         '
         'btnLogin
         '
-        Me.btnLogin.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.btnLogin.Image = Global.Auto_Shop_Invoicer.My.Resources.Resources.ok
         Me.btnLogin.Location = New System.Drawing.Point(13, 145)
         Me.btnLogin.Name = "btnLogin"

@@ -57,7 +57,6 @@ Partial Class frmToolsSoftwareActivation
         '
         'btnManualActivation
         '
-        Me.btnManualActivation.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.btnManualActivation.Image = My.Resources.Resources.process
         Me.btnManualActivation.Location = New System.Drawing.Point(6, 68)
         Me.btnManualActivation.Name = "btnManualActivation"

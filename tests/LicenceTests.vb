@@ -34,6 +34,8 @@ Public Class LicenceTests
                 OnNext(Sub(f)
                            CType(f, frmToolsSoftwareActivation).txtActivationCode.Text = "AAAA-BBBB-CCCC-DDDD"
                            CType(f, frmToolsSoftwareActivation).btnManualActivation.PerformClick()
+                           ' A wrong code leaves the form open for the re-entry.
+                           Assert.Equal(DialogResult.None, f.DialogResult)
                            f.Close()
                        End Sub)
                 Forms.frmToolsSplash.btnActivate.PerformClick()

@@ -21,6 +21,8 @@ Public Class LoginTests
                            LogIn(f, "tom", "")
                            LogIn(f, "bob", "wrench")
                            LogIn(f, "tom", "spanner")
+                           ' A refused login leaves the dialog open for the next try.
+                           Assert.Equal(DialogResult.None, f.DialogResult)
                            LogIn(f, "tom", "wrench")
                        End Sub)
                 Start(Validating)
