@@ -817,11 +817,12 @@ Public Class frmOrdersPayInvoice
     End Sub
 
     ''' <summary>
-    ''' Val reads only the leading numeric part, so "12abc" becomes 12 and "abc" becomes 0. The
-    ''' change is recomputed after every edit.
+    ''' CDbl reads the thousands separator that FormatNumber writes ("1,214.60"), where Val stops at
+    ''' it; other text goes through Val, which reads only the leading numeric part, so "12abc"
+    ''' becomes 12 and "abc" becomes 0. The change is recomputed after every edit.
     ''' </summary>
     Private Sub txtAmountTendered_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtAmountTendered.LostFocus
-        txtAmountTendered.Text = FormatNumber(Val(txtAmountTendered.Text), intPublicRoundingDecimalPlaces)
+        txtAmountTendered.Text = FormatNumber(If(IsNumeric(txtAmountTendered.Text), CDbl(txtAmountTendered.Text), Val(txtAmountTendered.Text)), intPublicRoundingDecimalPlaces)
         CalculateChangeDue()
     End Sub
 

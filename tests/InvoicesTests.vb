@@ -40,6 +40,11 @@ Public Class InvoicesTests
                    Dim form = CType(f, frmOrdersPayInvoice)
                    CType(form.GroupBox1.Controls(way), RadioButton).Checked = True
                    form.txtAmountTendered.Text = tendered
+                   ' Leaving the box twice keeps what it shows, 1,120.00 too.
+                   For Each leave In {1, 2}
+                       form.txtAmountTendered.Focus()
+                       form.btnProcessPayment.Focus()
+                   Next
                    form.btnProcessPayment.PerformClick()
                End Sub
     End Function
