@@ -61,7 +61,7 @@ Module Ui
                          Running = False
                          ' A dialog that closed is hidden, not open, and its default instance would
                          ' be shown again with the last result it gave.
-                         For Each window In Application.OpenForms.Cast(Of Form).Concat(GetType(MyProject.MyForms).GetFields().Select(Function(f) TryCast(f.GetValue(Forms), Form)).Where(Function(f) f IsNot Nothing)).ToList()
+                         For Each window In Application.OpenForms.Cast(Of Form).Concat(GetType(MyProject.MyForms).GetFields().Select(Function(f) f.GetValue(Forms)).OfType(Of Form)()).ToList()
                              window.Dispose()
                          Next
                          ' Lets Mono take the windows off the screen.
