@@ -6,13 +6,8 @@
 -- Settings. Settings2Ai holds the licence values and SettingsMain the login values in the
 -- program's own encoding (modNcryptDcrypt.Ncrypt, which is SQLite's hex of the text).
 CREATE TABLE Settings2Ai (ID INTEGER PRIMARY KEY AUTOINCREMENT, LD1 TEXT, LD2 TEXT, UC TEXT, XT3 TEXT, GD1 TEXT, E2 TEXT);
-CREATE TABLE SettingsMain (ID INTEGER PRIMARY KEY AUTOINCREMENT, BusinessName TEXT DEFAULT '', Street TEXT DEFAULT '', City TEXT DEFAULT '', State TEXT DEFAULT '', PostalCode TEXT DEFAULT '', Phone TEXT DEFAULT '', Fax TEXT DEFAULT '', EmailAddress TEXT DEFAULT '', EmailPassword TEXT DEFAULT '', SMTPHost TEXT DEFAULT '', Website TEXT DEFAULT '', Tax1Name TEXT DEFAULT '', Tax1Rate DOUBLE DEFAULT 0, Tax2Name TEXT DEFAULT '', Tax2Rate DOUBLE DEFAULT 0, TwoLevelsTaxation YESNO DEFAULT 0, SecondTaxApplyOnFirstTax YESNO DEFAULT 0, RoundingDecimalPlaces INTEGER DEFAULT 2, ValidateLogin TEXT, AdminPassword TEXT, AdminLoggedIn YESNO DEFAULT 0, EstimateFooter TEXT, RepairOrderFooter TEXT, PaymentReceiptFooter TEXT, ReturnFooter TEXT, MainImageName TEXT);
+CREATE TABLE SettingsMain (ID INTEGER PRIMARY KEY AUTOINCREMENT, BusinessName TEXT DEFAULT '', Street TEXT DEFAULT '', City TEXT DEFAULT '', State TEXT DEFAULT '', PostalCode TEXT DEFAULT '', Phone TEXT DEFAULT '', Fax TEXT DEFAULT '', EmailAddress TEXT DEFAULT '', EmailPassword TEXT DEFAULT '', SMTPHost TEXT DEFAULT '', Website TEXT DEFAULT '', Tax1Name TEXT DEFAULT '', Tax1Rate DOUBLE DEFAULT 0, Tax2Name TEXT DEFAULT '', Tax2Rate DOUBLE DEFAULT 0, TwoLevelsTaxation YESNO DEFAULT 0, SecondTaxApplyOnFirstTax YESNO DEFAULT 0, RoundingDecimalPlaces INTEGER DEFAULT 2, ValidateLogin TEXT, AdminPassword TEXT, AdminLoggedIn YESNO DEFAULT 0, ReturnFooter TEXT, MainImageName TEXT);
 CREATE TABLE SettingsAi (ID INTEGER PRIMARY KEY AUTOINCREMENT, EstimateFooter TEXT, RepairOrderFooter TEXT, RepairOrder2Footer TEXT, InvoiceFooter TEXT, PaymentReceiptFooter TEXT, PrintInvoices YESNO DEFAULT 1, PrintReceipts YESNO DEFAULT 0, ProcessCreditCards YESNO DEFAULT 0, PartialPaymentNumber INTEGER DEFAULT 0, CurrentPartialPaymentNumber INTEGER DEFAULT 0, CurrentOrderNumber INTEGER DEFAULT 0);
-CREATE TABLE SettingsFooters (ID INTEGER PRIMARY KEY AUTOINCREMENT, RepairOrder2 TEXT);
--- frmSettingsFooters writes some footers to SettingsMain and SettingsFooters and reads them all
--- back from SettingsAi: the triggers keep SettingsAi's copies.
-CREATE TRIGGER SettingsMainFooters AFTER UPDATE OF EstimateFooter, RepairOrderFooter, PaymentReceiptFooter ON SettingsMain BEGIN UPDATE SettingsAi SET EstimateFooter = NEW.EstimateFooter, RepairOrderFooter = NEW.RepairOrderFooter, PaymentReceiptFooter = NEW.PaymentReceiptFooter; END;
-CREATE TRIGGER SettingsFootersRepairOrder2 AFTER UPDATE OF RepairOrder2 ON SettingsFooters BEGIN UPDATE SettingsAi SET RepairOrder2Footer = NEW.RepairOrder2; END;
 
 -- Logins.
 CREATE TABLE SecuritySettings (ID INTEGER PRIMARY KEY AUTOINCREMENT, LoginID TEXT, AppID TEXT, CustomersView YESNO DEFAULT 0, CustomersModify YESNO DEFAULT 0, OrdersModify YESNO DEFAULT 0, SalesTicketsModify YESNO DEFAULT 0, Employees YESNO DEFAULT 0, InventoryModify YESNO DEFAULT 0, SuppliersModify YESNO DEFAULT 0, ServicesModify YESNO DEFAULT 0, JobPacksModify YESNO DEFAULT 0, MarketingModify YESNO DEFAULT 0, ReportsRun YESNO DEFAULT 0);
@@ -59,4 +54,3 @@ CREATE TABLE rptInvoiceAllPartsAi (ID INTEGER PRIMARY KEY AUTOINCREMENT, Qty CUR
 INSERT INTO Settings2Ai (LD1, LD2, UC, XT3, GD1, E2) VALUES (hex(date('now')), hex('trial'), '', hex('empty'), hex(date('now', '+30 days')), '');
 INSERT INTO SettingsMain (Tax1Name, Tax2Name, ValidateLogin, AdminPassword) VALUES ('Tax 1', 'Tax 2', hex('validateloginno'), hex('admin'));
 INSERT INTO SettingsAi (InvoiceFooter) VALUES ('Thank you for your business.');
-INSERT INTO SettingsFooters (RepairOrder2) VALUES ('');

@@ -26,8 +26,8 @@ Public Class frmSettingsFooters
         Validations()
         If booPassValidations = True Then
             WriteData()
-            ' The form closes once validation passes, even if WriteData only logged an error, so a
-            ' failed save shows the user nothing.
+            ' The form closes once validation passes, even if WriteData failed; LogError has then
+            ' shown the error.
             Me.Close()
         Else
             Exit Sub
@@ -62,21 +62,21 @@ Public Class frmSettingsFooters
                 cn.Open()
                 ' The statement has no WHERE clause, so the column is set on every row of the
                 ' table.
-                strSQL = "Update SettingsMain SET EstimateFooter=?"
+                strSQL = "Update SettingsAi SET EstimateFooter=?"
                 cmd = New OleDb.OleDbCommand(strSQL, cn)
                 ' OleDb binds parameters by position to each ?, not by name. The name given here
                 ' has no effect on the binding.
                 cmd.Parameters.AddWithValue("@EstimateFooter", txtFooter.Text)
                 cmd.ExecuteNonQuery()
             Catch ex As Exception
-                ' Errors are logged, not shown, and the user still sees the form close.
+                ' LogError shows the error, and the user still sees the form close.
                 LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
             End Try
         ElseIf frmSettingsMain.strFooterType = "repair order" Then
             Try
                 cn = New OleDb.OleDbConnection(strPublicConnectionString)
                 cn.Open()
-                strSQL = "Update SettingsMain SET RepairOrderFooter=?"
+                strSQL = "Update SettingsAi SET RepairOrderFooter=?"
                 cmd = New OleDb.OleDbCommand(strSQL, cn)
                 cmd.Parameters.AddWithValue("@RepairOrderFooter", txtFooter.Text)
                 cmd.ExecuteNonQuery()
@@ -87,9 +87,9 @@ Public Class frmSettingsFooters
             Try
                 cn = New OleDb.OleDbConnection(strPublicConnectionString)
                 cn.Open()
-                strSQL = "Update SettingsFooters SET RepairOrder2=?"
+                strSQL = "Update SettingsAi SET RepairOrder2Footer=?"
                 cmd = New OleDb.OleDbCommand(strSQL, cn)
-                cmd.Parameters.AddWithValue("@RepairOrder2", txtFooter.Text)
+                cmd.Parameters.AddWithValue("@RepairOrder2Footer", txtFooter.Text)
                 cmd.ExecuteNonQuery()
             Catch ex As Exception
                 LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
@@ -109,7 +109,7 @@ Public Class frmSettingsFooters
             Try
                 cn = New OleDb.OleDbConnection(strPublicConnectionString)
                 cn.Open()
-                strSQL = "Update SettingsMain SET PaymentReceiptFooter=?"
+                strSQL = "Update SettingsAi SET PaymentReceiptFooter=?"
                 cmd = New OleDb.OleDbCommand(strSQL, cn)
                 cmd.Parameters.AddWithValue("@PaymentReceiptFooter", txtFooter.Text)
                 cmd.ExecuteNonQuery()
@@ -128,6 +128,7 @@ Public Class frmSettingsFooters
                 LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
             End Try
         End If
+        cn.Close()
     End Sub
 
 
@@ -276,13 +277,13 @@ Public Class frmSettingsFooters
             Catch ex As Exception
                 LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
             End Try
-        ElseIf frmSettingsMain.strFooterType = "Invoice" Then
+        ElseIf frmSettingsMain.strFooterType = "return" Then
             Try
                 Dim cmd As OleDb.OleDbCommand
                 Dim cn As New OleDb.OleDbConnection
                 Dim dr As OleDb.OleDbDataReader
 
-                strSQL = "SELECT InvoiceFooter from SettingsAi"
+                strSQL = "SELECT ReturnFooter from SettingsMain"
 
                 cn = New OleDb.OleDbConnection(strPublicConnectionString)
                 cn.Open()
@@ -290,7 +291,7 @@ Public Class frmSettingsFooters
                 dr = cmd.ExecuteReader
 
                 If dr.Read Then
-                    txtFooter.Text = "" & dr.Item("InvoiceFooter")
+                    txtFooter.Text = "" & dr.Item("ReturnFooter")
                 End If
 
                 dr.Close()
