@@ -23,7 +23,7 @@ Public Class frmToolsSelectAccessDatabase
             .CheckFileExists = True
             .InitialDirectory = "C:\CalvaTor\db"
             .ShowDialog()
-            ' If the dialog is cancelled, FileName stays empty, so the path box is cleared.
+            ' If the dialog is cancelled, FileName stays empty, and the path box keeps its text.
             ofdFile = IO.Path.GetFileName(.FileName)
             strDBName = ofdFile
             strSelectedDBFileAndPath = .FileName
@@ -32,7 +32,7 @@ Public Class frmToolsSelectAccessDatabase
 
 
         Try
-            txtDatabasePath.Text = strSelectedDBFileAndPath
+            If strSelectedDBFileAndPath <> "" Then txtDatabasePath.Text = strSelectedDBFileAndPath
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -44,9 +44,10 @@ Public Class frmToolsSelectAccessDatabase
 
     ''' <summary>
     ''' Runs on every close, including Continue, and rebuilds the connection string from
-    ''' txtDatabasePath. Closing without picking a file saves an empty Data Source.
+    ''' txtDatabasePath. Closing without picking a file keeps the connection as it was.
     ''' </summary>
     Private Sub frmToolsSelectAccessDatabase_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        If txtDatabasePath.Text = "" Then Exit Sub
 
         strPublicConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & txtDatabasePath.Text & ";Jet OLEDB:Database Password=YOUR_DB_PASSWORD;"
         ' PathToData holds the full connection string, not just the file path.

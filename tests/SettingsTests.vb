@@ -160,6 +160,7 @@ Public Class SettingsTests
                 Start()
                 Dim database = IO.Path.Combine(DataFolder, "Ai.mdb")
                 Dim folderSaved As String = ""
+                Dim picked As String = ""
                 Try
                     OnNext(Sub(f)
                                Dim settings = CType(f, frmSettingsMain)
@@ -176,10 +177,17 @@ Public Class SettingsTests
                                folderSaved = MySettings.Default.PathToData
                                OnNext(Sub(g)
                                           Dim selectDatabase = CType(g, frmToolsSelectAccessDatabase)
-                                          OnNext(Sub(d) OpenFile(d, database))
+                                          OnNext(Sub(d) OpenFile(d, database),
+                                                 Sub(d) AllControls(d).OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Cancel").PerformClick())
                                           selectDatabase.btnFind.PerformClick()
+                                          ' Find cancelled keeps the database picked before.
+                                          selectDatabase.btnFind.PerformClick()
+                                          picked = selectDatabase.txtDatabasePath.Text
                                           selectDatabase.btnContinue.PerformClick()
                                       End Sub)
+                               settings.btnSelectDatabase.PerformClick()
+                               ' Continue without a pick keeps the database.
+                               OnNext(Sub(g) CType(g, frmToolsSelectAccessDatabase).btnContinue.PerformClick())
                                settings.btnSelectDatabase.PerformClick()
                                OnNext(Sub(g) CType(g, frmToolsRepairStatusOptions).btnClose.PerformClick())
                                settings.btnRepairStatusOptions.PerformClick()
@@ -187,6 +195,7 @@ Public Class SettingsTests
                            End Sub)
                     Forms.frmMain.btnSettings.PerformClick()
                     Assert.Equal(DataFolder, folderSaved)
+                    Assert.Equal(database, picked)
                     Assert.Equal("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & database & ";Jet OLEDB:Database Password=YOUR_DB_PASSWORD;", MySettings.Default.PathToData)
                     Assert.Empty(Messages)
                 Finally
