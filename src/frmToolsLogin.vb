@@ -71,6 +71,7 @@ Public Class frmToolsLogin
                     strSQL += "AdminLoggedIn=" & True
                     cmd = New OleDbCommand(strSQL, cn)
                     cmd.ExecuteNonQuery()
+                    cn.Close()
                     MsgBox("Item Updated.", MsgBoxStyle.Information, Nothing)
                 Catch ex As Exception
                     LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
@@ -99,11 +100,13 @@ Public Class frmToolsLogin
                         If objDR("Password") <> txtPassword.Text Then
                             MsgBox("Invalid Password.", MsgBoxStyle.Exclamation, "Ai")
                             booPassValidation = False
+                            objCN.Close()
                             Exit Sub
                         End If
                     Else
                         MsgBox("Invalid LoginID.", MsgBoxStyle.Exclamation, "Ai")
                         booPassValidation = False
+                        objCN.Close()
                         Exit Sub
                     End If
 
@@ -150,6 +153,8 @@ Public Class frmToolsLogin
     End Sub
 
     Private Sub txtLoginID_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtLoginID.TextChanged
+        Dim intCaret As Integer = txtLoginID.SelectionStart
         txtLoginID.Text = LCase(txtLoginID.Text)
+        txtLoginID.SelectionStart = intCaret
     End Sub
 End Class

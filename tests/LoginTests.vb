@@ -16,6 +16,7 @@ Public Class LoginTests
 
     <Fact>
     Public Sub TechnicianLogsInAfterRefusalsAndLosesToolsAndReports()
+        Dim typed As String = ""
         Run(Sub()
                 OnNext(Sub(f)
                            LogIn(f, "tom", "")
@@ -23,6 +24,11 @@ Public Class LoginTests
                            LogIn(f, "tom", "spanner")
                            ' A refused login leaves the dialog open for the next try.
                            Assert.Equal(DialogResult.None, f.DialogResult)
+                           ' Typed a key at a time, a capital is lowered where it was typed.
+                           For Each key In "Tom"
+                               CType(f, frmToolsLogin).txtLoginID.SelectedText = key
+                           Next
+                           typed = CType(f, frmToolsLogin).txtLoginID.Text
                            LogIn(f, "tom", "wrench")
                        End Sub)
                 Start(Validating)
@@ -32,6 +38,7 @@ Public Class LoginTests
                 Assert.False(Forms.frmMain.ReportsToolStripMenuItem.Enabled)
                 Assert.Equal({"tom"}, Sql("select LoginID from LiveLogins"))
             End Sub)
+        Assert.Equal("tom", typed)
     End Sub
 
     <Fact>
