@@ -374,7 +374,7 @@ Public Class frmMain
         'CHECK TO SEE HOW MANY TERMINALS ARE LOGGED IN FOR THIS APP
         Try
             con = New OleDbConnection
-            strSQL = "select * from LiveLogins where AppID LIKE ? and LoginID=?"
+            strSQL = "select * from LiveLogins where AppID LIKE ? and LoginID=? order by ID"
             con = New OleDbConnection(strPublicConnectionString)
             con.Open()
             cmd = New OleDbCommand(strSQL, con)
@@ -383,8 +383,8 @@ Public Class frmMain
             dtr = cmd.ExecuteReader
             Do While dtr.Read
                 intCountLogins = intCountLogins + 1
-                ' Reader order is not fixed because the query has no ORDER BY, so intBadlogin
-                ' holds the ID of whichever row came last, which may belong to another machine.
+                ' Rows come in ID order, so intBadlogin holds the newest row, the login that
+                ' came last.
                 intBadlogin = dtr("ID")
             Loop
             dtr.Close()
@@ -455,6 +455,7 @@ Public Class frmMain
             cmd.Parameters.AddWithValue("?", Environment.MachineName.ToString)
             cmd.Parameters.AddWithValue("?", strPublicAppID)
             cmd.ExecuteNonQuery()
+            con.Close()
         Catch ex As Exception
             strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod.Name
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
@@ -479,6 +480,7 @@ Public Class frmMain
             cmd.Parameters.AddWithValue("?", "%" & strPublicAppID & "%")
             cmd.Parameters.AddWithValue("?", Environment.MachineName.ToString)
             cmd.ExecuteNonQuery()
+            con.Close()
         Catch ex As Exception
             LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
         End Try
@@ -518,6 +520,7 @@ Public Class frmMain
                         strSQL2 = "DELETE from LiveLogins where ID=" & dtr("ID")
                         cmd2 = New OleDbCommand(strSQL2, con2)
                         cmd2.ExecuteNonQuery()
+                        con2.Close()
                     Catch ex As Exception
                         strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod.Name
                         LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
@@ -639,6 +642,7 @@ Public Class frmMain
                     cmd2.Parameters.AddWithValue("?", dtr("Category").ToString)
                     cmd2.Parameters.AddWithValue("?", dtr("SubCategory").ToString)
                     cmd2.ExecuteNonQuery()
+                    con2.Close()
                 Catch ex As Exception
                     LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
                 End Try
@@ -651,8 +655,8 @@ Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Two passes feed tmpOrderPartNames. The first adds only the SubCategory of each PartsMain
-    ''' row. The second adds each distinct non-inventoried part found on orders.
+    ''' Two passes feed tmpOrderPartNames. The first adds each PartsMain row. The second adds each
+    ''' distinct non-inventoried part found on orders.
     ''' </summary>
     Private Sub PopulatePartNameTempTable()
         strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod.Name
@@ -677,12 +681,19 @@ Public Class frmMain
                     con2 = New OleDbConnection(strPublicConnectionString)
                     con2.Open()
                     strSQL2 = "Insert into tmpOrderPartNames ("
-                    strSQL2 = strSQL2 & "SubCategory"
+                    strSQL2 = strSQL2 & "PartName, "
+                    strSQL2 = strSQL2 & "Category, "
+                    strSQL2 = strSQL2 & "SubCategory "
                     strSQL2 = strSQL2 & ") Values ("
+                    strSQL2 += "?,"
+                    strSQL2 += "?,"
                     strSQL2 += "?)"
                     cmd2 = New OleDbCommand(strSQL2, con2)
+                    cmd2.Parameters.AddWithValue("?", dtr("PartName").ToString)
+                    cmd2.Parameters.AddWithValue("?", dtr("Category").ToString)
                     cmd2.Parameters.AddWithValue("?", dtr("SubCategory").ToString)
                     cmd2.ExecuteNonQuery()
+                    con2.Close()
                 Catch ex As Exception
                     LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
                 End Try
@@ -722,6 +733,7 @@ Public Class frmMain
                     cmd4.Parameters.AddWithValue("?", dtr2("Category").ToString)
                     cmd4.Parameters.AddWithValue("?", dtr2("SubCategory").ToString)
                     cmd4.ExecuteNonQuery()
+                    con4.Close()
                 Catch ex As Exception
                     LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
                 End Try

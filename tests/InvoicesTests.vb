@@ -7,13 +7,14 @@ Imports Auto_Shop_Invoicer
 Public Class InvoicesTests
 
     ''' <summary>
-    ''' Taxes of 7 % and 5 %, a customer with a vehicle, one with none, and a labor name.
+    ''' Taxes of 7 % and 5 %, a customer with a vehicle, one with none, a labor name and a part.
     ''' </summary>
     Private Sub StartShop()
         Start("UPDATE SettingsMain SET Tax1Rate=0.07, Tax2Rate=0.05, Tax1Name='State Tax', Tax2Name='City Tax', BusinessName='Main Street Garage', EmailAddress='shop@example.com', Website='www.example.com'")
         Sql("INSERT INTO CustomersMain (FirstName, LastName, Street, City, State, PostalCode, Email, AppID) VALUES ('Ann', 'Lee', '1 Elm St', 'Springfield', 'IL', '62701', 'ann@example.com', '1'), ('Bob', 'Roe', '', '', '', '', '', '1')")
         Sql("INSERT INTO CustomersVehicles (CustomerID, YearMakeModel, VIN, LicensePlate, Mileage, AppID) VALUES (1, '2015 Honda Civic', '2HGFB2F5XFH000001', 'ABC123', '85000', '1')")
         Sql("INSERT INTO LaborMain (LaborName, AppID) VALUES ('Oil change', '1')")
+        Sql("INSERT INTO PartsMain (PartName, Category, SubCategory, AppID) VALUES ('Air filter', 'Engine', 'Filters', '1')")
     End Sub
 
     Private Sub FindAnn(ByVal f As Form)
@@ -98,7 +99,7 @@ Public Class InvoicesTests
 
     ''' <summary>
     ''' The second order of a session: the form starts anew with the next number, its name lists
-    ''' hold the labor names and the part typed on the first order, and it is paid by card.
+    ''' hold the labor names, the parts and the part typed on the first order, and it is paid by card.
     ''' </summary>
     <Fact>
     Public Sub SecondInvoiceIsPaidByCard()
@@ -131,7 +132,7 @@ Public Class InvoicesTests
                        Pay("1120", "radVisa"),
                        Print(shown))
                 Forms.frmMain.btnInvoices.PerformClick()
-                Assert.Equal({"Open Order", "0", "0.00", "Oil change", "Wiper blades", "Closed Order"}, seen)
+                Assert.Equal({"Open Order", "0", "0.00", "Oil change", "Air filter", "Wiper blades", "Closed Order"}, seen)
                 Assert.Equal({"Ann Lee #2 1120", "Oil change 1000"}, shown)
                 Assert.Equal({"Cash|None|0|22.4", "Credit|Visa|1120|0"}, Sql("select PaymentType || '|' || CreditCardType || '|' || CreditCardAmount || '|' || CashAmount from SalesMain order by ID"))
                 ' The pay form shows amounts of 1000 and more with a thousands separator.
