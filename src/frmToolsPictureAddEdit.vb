@@ -66,6 +66,7 @@ Public Class frmToolsPictureAddEdit
             PictureBox1.Image = System.Drawing.Bitmap.FromFile(Path.Combine(My.Settings.PictureFolder, strImageName))
         Catch ex As Exception
             MsgBox(ex.Message)
+            strImageName = ""
         End Try
     End Sub
 

@@ -26,7 +26,7 @@ Public Class frmToolsSendSingleEmail
             smtp.UseDefaultCredentials = False
             smtp.Credentials = nc
 
-            ' A blank or malformed address throws here, and the Catch below takes it, so nothing
+            ' A blank or malformed address throws here, and the Catch below shows it, so nothing
             ' is sent.
             mm.To.Add(New MailAddress(txtEmailAddress.Text)) 'Add the recipient.
             mm.From = New MailAddress(EmailAddress) 'Specify the sender. 
@@ -48,9 +48,12 @@ Public Class frmToolsSendSingleEmail
             smtp.Host = SMTPHost
 
             smtp.Send(mm)
+            smtp.Dispose()
+            mm.Dispose()
 
         Catch ex As Exception
-
+            strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod.Name
+            LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & ex.Message & " ")
         End Try
     End Sub
 

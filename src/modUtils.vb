@@ -188,6 +188,7 @@ Module modUtils
             ThisConnection.Open()
             ThisCommand = New OleDb.OleDbCommand(strDropTable, ThisConnection)
             ThisCommand.ExecuteNonQuery()
+            ThisConnection.Close()
         Catch ex As Exception
         End Try
     End Sub
@@ -341,6 +342,7 @@ Module modUtils
             Dim strIncrementOrderNumber As String = "Update SettingsAi SET " & FieldName & " = " & NewOrderNumber
             Dim getincrementordernumber1 As New OleDb.OleDbCommand(strIncrementOrderNumber, ThisConnection)
             getincrementordernumber1.ExecuteNonQuery()
+            ThisConnection.Close()
         Catch ex As Exception
             LogError("modUtils: " & strPublicProcedureName & ": " & ex.Message & " ")
         End Try
@@ -389,6 +391,7 @@ Module modUtils
             ThisCommand = New OleDb.OleDbCommand(strWriteSettingsTable, ThisConnection)
             ThisCommand.Parameters.AddWithValue("@Value", "" & Value)
             ThisCommand.ExecuteNonQuery()
+            ThisConnection.Close()
         Catch ex As Exception
             LogError("modUtils: " & strPublicProcedureName & ": " & ex.Message & " ")
         End Try
@@ -405,6 +408,7 @@ Module modUtils
             Dim strWriteSettingsTable As String = "Update " & Tablename & " SET " & Fieldname & " = '" & Value & "'"
             ThisCommand = New OleDb.OleDbCommand(strWriteSettingsTable, ThisConnection)
             ThisCommand.ExecuteNonQuery()
+            ThisConnection.Close()
         Catch ex As Exception
             LogError("modUtils: " & strPublicProcedureName & ": " & ex.Message & " ")
         End Try
@@ -823,6 +827,7 @@ Module modUtils
             cmdwrite = New OleDb.OleDbCommand(strRemoveAppID, ThisConnection)
             cmdwrite.Parameters.AddWithValue("@AppID", "" & Replace(GetAppIDForRemove(TableName, RecordID), strPublicAppID, ""))
             cmdwrite.ExecuteNonQuery()
+            ThisConnection.Close()
         Catch ex As Exception
             LogError("modUtils: " & strPublicProcedureName & ": " & ex.Message & " ")
         End Try
@@ -1147,7 +1152,7 @@ Module modUtils
             End Try
         Else 'Create it.
             Try
-                dir = System.IO.Directory.CreateDirectory(dir.Name)
+                dir = System.IO.Directory.CreateDirectory(dir.FullName)
                 Dim stream As System.IO.FileStream = System.IO.File.Create(strLogFileNameToWriteTo)
                 Dim str As System.IO.StreamWriter = New System.IO.StreamWriter(stream)
                 With str

@@ -118,6 +118,8 @@ Public Class CustomersTests
                                                         End Sub
                     sink.BeginOutputReadLine()
                     WaitFor(Function() Listening())
+                    ' A log folder not made yet.
+                    strPublicLogFileLocation = IO.Path.Combine(DataFolder, "logs")
                     OnNext(Sub(f)
                                OnNext(Sub(m)
                                           Dim customer = CType(m, frmCustomersMod)
@@ -139,7 +141,9 @@ Public Class CustomersTests
                     Assert.Contains("Subject: Your car is ready", text)
                     Assert.Contains("Pick it up any time.", text)
                     Assert.DoesNotContain("No address", text)
-                    Assert.Empty(Messages)
+                    ' The blank address is shown and logged.
+                    Assert.StartsWith("frmToolsSendSingleEmail: btnSendEmail_Click: ", Messages.Single())
+                    Assert.Contains(Messages(0), IO.File.ReadAllText(IO.Path.Combine(DataFolder, "logs", "Auto Shop Invoicer LogFile.log")))
                     Assert.Empty(Sql("select ID from CustomersMain"))
                 End Sub)
         Finally
@@ -152,14 +156,28 @@ Public Class CustomersTests
         Run(Sub()
                 Start(Makes)
                 MySettings.Default.PictureFolder = ""
+                Dim photo = IO.Path.Combine(DataFolder, "car.bmp")
+                Using bitmap As New Drawing.Bitmap(8, 8)
+                    bitmap.Save(photo, Drawing.Imaging.ImageFormat.Bmp)
+                End Using
                 OnNext(Sub(f)
                            OnNext(Sub(m)
                                       Dim customer = CType(m, frmCustomersMod)
                                       customer.btnSaveAndClose.PerformClick()
                                       OnNext(Sub(v)
-                                                 CType(v, frmCustomersAddEditVehicle).btnPicture.PerformClick()
-                                                 CType(v, frmCustomersAddEditVehicle).btnSaveAndClose.PerformClick()
-                                                 CType(v, frmCustomersAddEditVehicle).btnClose.PerformClick()
+                                                 Dim vehicle = CType(v, frmCustomersAddEditVehicle)
+                                                 vehicle.btnPicture.PerformClick()
+                                                 ' A pictures folder that is gone: the copy fails, and the picture saved is none.
+                                                 MySettings.Default.PictureFolder = IO.Path.Combine(DataFolder, "gone")
+                                                 OnNext(Sub(p)
+                                                            OnNext(Sub(d) OpenFile(d, photo))
+                                                            CType(p, frmToolsPictureAddEdit).btnFindPicture.PerformClick()
+                                                            CType(p, frmToolsPictureAddEdit).btnSaveAndClose.PerformClick()
+                                                        End Sub)
+                                                 vehicle.btnPicture.PerformClick()
+                                                 Assert.Null(vehicle.PictureBox1.Image)
+                                                 vehicle.btnSaveAndClose.PerformClick()
+                                                 vehicle.btnClose.PerformClick()
                                              End Sub)
                                       customer.btnAddVehicle.PerformClick()
                                       OnNext(Sub(e) Send(e, "", ""))
@@ -170,6 +188,8 @@ Public Class CustomersTests
                            CType(f, frmCustomersMain).btnClose.PerformClick()
                        End Sub)
                 Forms.frmMain.btnCustomers.PerformClick()
+                Assert.Contains(IO.Path.Combine(DataFolder, "gone"), Messages(2))
+                Messages.RemoveAt(2)
                 Assert.Equal({"Invalid Customer Name.",
                               "Your pictures folder has not been set." & vbCrLf & "Set your pictures folder in Settings.",
                               "Invalid Year, Make or Model.",
