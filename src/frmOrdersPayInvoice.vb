@@ -191,6 +191,7 @@ Public Class frmOrdersPayInvoice
             cmd.Parameters.AddWithValue("?", Val(frmOrdersMod.txtTotal.Text))
             cmd.Parameters.AddWithValue("?", dblAmountPaid)
             cmd.ExecuteNonQuery()
+            cn.Close()
 
         Catch exError As Exception
             ' The exception is logged and not rethrown. The click handler therefore goes on to
@@ -239,7 +240,7 @@ Public Class frmOrdersPayInvoice
                 ' WriteInvoiceMain read them from there instead of taking them as arguments. Both
                 ' must be assigned before those calls.
                 intSalesID = GetMainID("SalesMain", "OrderType")
-                strOrderType = "test"
+                strOrderType = "" & dr("OrderType")
                 intEstimatesInvoicesID = modUtils.GetMainID("EstimatesInvoicesMain", "OrderType")
 
                 ' Positional mapping: dblSubTotal becomes TotalAmount, dblTotal becomes
@@ -414,6 +415,7 @@ Public Class frmOrdersPayInvoice
             cmd.Parameters.AddWithValue("?", "" & txtComments.Text)
             cmd.Parameters.AddWithValue("?", intSalesID)
             cmd.ExecuteNonQuery()
+            cn.Close()
         Catch exError As Exception
             strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
             Call modUtils.LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & exError.Message & " ")
@@ -437,6 +439,7 @@ Public Class frmOrdersPayInvoice
             cmd.Parameters.AddWithValue("?", frmMain.intOrderID)
             dr = cmd.ExecuteReader
             While dr.Read
+                dblCost = Val("" & dr("Qty")) * Val("" & dr("Cost"))
                 ' Qty is read with Val as a Double and passed to an Integer parameter, so it is
                 ' rounded half to even: 2.5 becomes 2 and 3.5 becomes 4. ItemType, ItemCode and
                 ' ItemName go through CStr, which throws on a null column and ends the loop
@@ -500,6 +503,7 @@ Public Class frmOrdersPayInvoice
             cmd.Parameters.AddWithValue("?", Tax2)
             cmd.Parameters.AddWithValue("?", LaborHours)
             cmd.ExecuteNonQuery()
+            cn.Close()
         Catch exError As Exception
             strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
             Call modUtils.LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & exError.Message & " ")
@@ -586,6 +590,7 @@ Public Class frmOrdersPayInvoice
             cmd.Parameters.AddWithValue("?", "" & modUtils.GetStringSetting("SettingsAi", "InvoiceFooter"))
             cmd.Parameters.AddWithValue("?", intEstimatesInvoicesID)
             cmd.ExecuteNonQuery()
+            cn.Close()
         Catch exError As Exception
             strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
             Call modUtils.LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & exError.Message & " ")
@@ -670,6 +675,7 @@ Public Class frmOrdersPayInvoice
             cmd.Parameters.AddWithValue("?", "" & Comments)
             cmd.Parameters.AddWithValue("?", "" & PartCondition)
             cmd.ExecuteNonQuery()
+            cn.Close()
         Catch exError As Exception
             strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
             Call modUtils.LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & exError.Message & " ")
@@ -687,6 +693,7 @@ Public Class frmOrdersPayInvoice
             cmd = New OleDbCommand(strUpdateData, cn)
             cmd.Parameters.AddWithValue("?", frmMain.intOrderID)
             cmd.ExecuteNonQuery()
+            cn.Close()
         Catch exError As Exception
             strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name
             Call modUtils.LogError(Me.Name.ToString & ": " & strPublicProcedureName & ": " & exError.Message & " ")

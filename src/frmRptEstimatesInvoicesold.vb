@@ -43,14 +43,16 @@ Public Class frmRptEstimatesInvoicesold
 			' Fill opens the connection itself and closes it again, since it is passed in closed.
 			Dim cn As New OleDb.OleDbConnection(strPublicConnectionString)
 			Dim da As New OleDb.OleDbDataAdapter("select * from EstimatesInvoicesMain", cn)
-			Dim da2 As New OleDb.OleDbDataAdapter("select * from EstimatesInvoicesItems where OrderID=301 and ItemType='Parts'", cn)
+			Dim da2 As New OleDb.OleDbDataAdapter("select * from EstimatesInvoicesItems where OrderID=? and ItemType='Parts'", cn)
+			da2.SelectCommand.Parameters.AddWithValue("?", frmMain.intOrderID)
 
 			ds = New DataSet()
 			ds2 = New DataSet()
+			ds3 = New DataSet()
 			da.Fill(ds, "EstimatesInvoicesMain")
 			' SetDataSource pairs DataSet tables with report tables by name, so the names given to
 			' Fill must stay as they are.
-			da2.Fill(ds, "EstimatesInvoicesItems")
+			da2.Fill(ds2, "EstimatesInvoicesItems")
 
 			Dim rptReport As New rptEstimatesInvoices
 			rptReport.SetDataSource(ds)

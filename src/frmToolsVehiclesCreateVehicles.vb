@@ -750,6 +750,7 @@ Public Class frmToolsVehiclesCreateVehicles
             ' too long for its column, or a syntax error anywhere in the built text. The number of
             ' rows affected is not checked.
             cmdVanilla.ExecuteNonQuery()
+            cnnVanilla.Close()
         Catch ex As Exception
             ' The procedure name is stored in the shared variable before logging, so the log line
             ' can say where the error happened. Here it resolves to PopulateMakesAndModels. The
