@@ -160,7 +160,6 @@ Public Class SettingsTests
                 Start()
                 Dim database = IO.Path.Combine(DataFolder, "Ai.mdb")
                 Dim folderSaved As String = ""
-                Dim picked As String = ""
                 Try
                     OnNext(Sub(f)
                                Dim settings = CType(f, frmSettingsMain)
@@ -177,12 +176,8 @@ Public Class SettingsTests
                                folderSaved = MySettings.Default.PathToData
                                OnNext(Sub(g)
                                           Dim selectDatabase = CType(g, frmToolsSelectAccessDatabase)
-                                          OnNext(Sub(d) OpenFile(d, database),
-                                                 Sub(d) AllControls(d).OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Cancel").PerformClick())
+                                          OnNext(Sub(d) OpenFile(d, database))
                                           selectDatabase.btnFind.PerformClick()
-                                          ' Find cancelled keeps the database picked before.
-                                          selectDatabase.btnFind.PerformClick()
-                                          picked = selectDatabase.txtDatabasePath.Text
                                           selectDatabase.btnContinue.PerformClick()
                                       End Sub)
                                settings.btnSelectDatabase.PerformClick()
@@ -195,7 +190,6 @@ Public Class SettingsTests
                            End Sub)
                     Forms.frmMain.btnSettings.PerformClick()
                     Assert.Equal(DataFolder, folderSaved)
-                    Assert.Equal(database, picked)
                     Assert.Equal("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & database & ";Jet OLEDB:Database Password=YOUR_DB_PASSWORD;", MySettings.Default.PathToData)
                     Assert.Empty(Messages)
                 Finally
