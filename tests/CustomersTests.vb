@@ -55,10 +55,6 @@ Public Class CustomersTests
                 Start(Makes)
                 Sql("insert into CustomersMain (FirstName, LastName, FullName, AppID) values ('Ann', 'Lee', 'Ann Lee', '1')")
                 MySettings.Default.PictureFolder = IO.Directory.CreateDirectory(IO.Path.Combine(DataFolder, "pictures")).FullName
-                Dim photo = IO.Path.Combine(DataFolder, "car.bmp")
-                Using bitmap As New Drawing.Bitmap(8, 8)
-                    bitmap.Save(photo, Drawing.Imaging.ImageFormat.Bmp)
-                End Using
                 OnNext(Sub(f)
                            OnNext(Sub(m)
                                       Dim customer = CType(m, frmCustomersMod)
@@ -69,11 +65,7 @@ Public Class CustomersTests
                                                  vehicle.cmbModel.SelectedItem = "Civic"
                                                  vehicle.txtVIN.Text = "1HGES16504L000001"
                                                  vehicle.txtLicensePlate.Text = "ABC123"
-                                                 OnNext(Sub(p)
-                                                            OnNext(Sub(d) OpenFile(d, photo))
-                                                            CType(p, frmToolsPictureAddEdit).btnFindPicture.PerformClick()
-                                                            CType(p, frmToolsPictureAddEdit).btnSaveAndClose.PerformClick()
-                                                        End Sub)
+                                                 OnNext(PickNewPhoto())
                                                  vehicle.btnPicture.PerformClick()
                                                  vehicle.btnSaveAndClose.PerformClick()
                                              End Sub)
@@ -156,10 +148,6 @@ Public Class CustomersTests
         Run(Sub()
                 Start(Makes)
                 MySettings.Default.PictureFolder = ""
-                Dim photo = IO.Path.Combine(DataFolder, "car.bmp")
-                Using bitmap As New Drawing.Bitmap(8, 8)
-                    bitmap.Save(photo, Drawing.Imaging.ImageFormat.Bmp)
-                End Using
                 OnNext(Sub(f)
                            OnNext(Sub(m)
                                       Dim customer = CType(m, frmCustomersMod)
@@ -169,11 +157,7 @@ Public Class CustomersTests
                                                  vehicle.btnPicture.PerformClick()
                                                  ' A pictures folder that is gone: the copy fails, and the picture saved is none.
                                                  MySettings.Default.PictureFolder = IO.Path.Combine(DataFolder, "gone")
-                                                 OnNext(Sub(p)
-                                                            OnNext(Sub(d) OpenFile(d, photo))
-                                                            CType(p, frmToolsPictureAddEdit).btnFindPicture.PerformClick()
-                                                            CType(p, frmToolsPictureAddEdit).btnSaveAndClose.PerformClick()
-                                                        End Sub)
+                                                 OnNext(PickNewPhoto())
                                                  vehicle.btnPicture.PerformClick()
                                                  Assert.Null(vehicle.PictureBox1.Image)
                                                  vehicle.btnSaveAndClose.PerformClick()
@@ -234,6 +218,22 @@ Public Class CustomersTests
         customer.txtEmail.Text = email
         customer.btnSaveAndClose.PerformClick()
     End Sub
+
+    ''' <summary>
+    ''' The picture dialog's step: finds a new small bitmap in the data folder of the test, then
+    ''' saves and closes.
+    ''' </summary>
+    Private Shared Function PickNewPhoto() As Action(Of Form)
+        Dim photo = IO.Path.Combine(DataFolder, "car.bmp")
+        Using bitmap As New Drawing.Bitmap(8, 8)
+            bitmap.Save(photo, Drawing.Imaging.ImageFormat.Bmp)
+        End Using
+        Return Sub(p)
+                   OnNext(Sub(d) OpenFile(d, photo))
+                   CType(p, frmToolsPictureAddEdit).btnFindPicture.PerformClick()
+                   CType(p, frmToolsPictureAddEdit).btnSaveAndClose.PerformClick()
+               End Sub
+    End Function
 
     Private Shared Sub Send(ByVal form As Form, ByVal subject As String, ByVal body As String)
         Dim email = CType(form, frmToolsSendSingleEmail)
