@@ -1,12 +1,544 @@
-Option Strict Off
-Option Explicit On
-
 Partial Public Class CalvaTorDataSet
     Inherits Global.System.Data.DataSet
     
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class CustomersMainDataTable
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
+        
+        Private columnID As Global.System.Data.DataColumn
+        
+        Private columnOnlineCustID As Global.System.Data.DataColumn
+        
+        Private columnCompanyName As Global.System.Data.DataColumn
+        
+        Private columnFirstName As Global.System.Data.DataColumn
+        
+        Private columnLastName As Global.System.Data.DataColumn
+        
+        Private columnFullName As Global.System.Data.DataColumn
+        
+        Private columnCategory As Global.System.Data.DataColumn
+        
+        Private columnHomePhone As Global.System.Data.DataColumn
+        
+        Private columnWorkPhone As Global.System.Data.DataColumn
+        
+        Private columnCellPhone As Global.System.Data.DataColumn
+        
+        Private columnPager As Global.System.Data.DataColumn
+        
+        Private columnContactPhone As Global.System.Data.DataColumn
+        
+        Private columnStreet As Global.System.Data.DataColumn
+        
+        Private columnStreet2 As Global.System.Data.DataColumn
+        
+        Private columnStreet3 As Global.System.Data.DataColumn
+        
+        Private columnCity As Global.System.Data.DataColumn
+        
+        Private columnState As Global.System.Data.DataColumn
+        
+        Private columnPostalCode As Global.System.Data.DataColumn
+        
+        Private columnEmail As Global.System.Data.DataColumn
+        
+        Private columnFirstVisit As Global.System.Data.DataColumn
+        
+        Private columnBirthday As Global.System.Data.DataColumn
+        
+        Private columnAnniversary As Global.System.Data.DataColumn
+        
+        Private columnSpecialDay As Global.System.Data.DataColumn
+        
+        Private columnPayments As Global.System.Data.DataColumn
+        
+        Private columnComments As Global.System.Data.DataColumn
+        
+        Private columnCityStateZip As Global.System.Data.DataColumn
+        
+        Private columnReferredBy As Global.System.Data.DataColumn
+        
+        Private columnTaxID As Global.System.Data.DataColumn
+        
+        Private columnPartsMarkup As Global.System.Data.DataColumn
+        
+        Private columnLaborRate As Global.System.Data.DataColumn
+        
+        Private columnStatus As Global.System.Data.DataColumn
+        
+        Private columnTaxExempt As Global.System.Data.DataColumn
+        
+        Private columnWebsite As Global.System.Data.DataColumn
+        
+        Private columnAccountNumber As Global.System.Data.DataColumn
+        
+        Private columnBillName As Global.System.Data.DataColumn
+        
+        Private columnBillStreet As Global.System.Data.DataColumn
+        
+        Private columnBillCity As Global.System.Data.DataColumn
+        
+        Private columnBillState As Global.System.Data.DataColumn
+        
+        Private columnBillPostalCode As Global.System.Data.DataColumn
+        
+        Private columnBillChargeLimit As Global.System.Data.DataColumn
+        
+        Private columnBillAttention As Global.System.Data.DataColumn
+        
+        Private columnBillTerms As Global.System.Data.DataColumn
+        
+        Private columnTaxExemptID As Global.System.Data.DataColumn
+        
+        Private columnTerms As Global.System.Data.DataColumn
+        
+        Private columnEnableOnlineLogin As Global.System.Data.DataColumn
+        
+        Private columnLID As Global.System.Data.DataColumn
+        
+        Private columnPassword As Global.System.Data.DataColumn
+        
+        Private columnLastLogin As Global.System.Data.DataColumn
+        
+        Private columnPreferredEmployeeID As Global.System.Data.DataColumn
+        
+        Private columnPartsDiscount As Global.System.Data.DataColumn
+        
+        Private columnLaborDiscount As Global.System.Data.DataColumn
+        
+        Private columnOtherDiscount As Global.System.Data.DataColumn
+        
+        Private columnImageName As Global.System.Data.DataColumn
+        
+        Private columnGender As Global.System.Data.DataColumn
+        
+        Private columnEnableApptMessage As Global.System.Data.DataColumn
+        
+        Private columnApptMessage As Global.System.Data.DataColumn
+        
+        Private columnLoyaltyPoints As Global.System.Data.DataColumn
+        
+        Private columnAppID As Global.System.Data.DataColumn
+        
+        Private columnUpload As Global.System.Data.DataColumn
+        
+        Private columnUploaded As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "CustomersMain"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property OnlineCustIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOnlineCustID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CompanyNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCompanyName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property FirstNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFirstName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LastNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLastName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property FullNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFullName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CategoryColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCategory
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property HomePhoneColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHomePhone
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property WorkPhoneColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnWorkPhone
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CellPhoneColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCellPhone
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PagerColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPager
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ContactPhoneColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnContactPhone
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property StreetColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStreet
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Street2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStreet2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Street3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStreet3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CityColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCity
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property StateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnState
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PostalCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPostalCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property EmailColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEmail
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property FirstVisitColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFirstVisit
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property BirthdayColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBirthday
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property AnniversaryColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAnniversary
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SpecialDayColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSpecialDay
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PaymentsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPayments
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CommentsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnComments
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CityStateZipColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCityStateZip
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ReferredByColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnReferredBy
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TaxIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTaxID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PartsMarkupColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPartsMarkup
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LaborRateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLaborRate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property StatusColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStatus
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TaxExemptColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTaxExempt
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property WebsiteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnWebsite
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property AccountNumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAccountNumber
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property BillNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBillName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property BillStreetColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBillStreet
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property BillCityColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBillCity
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property BillStateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBillState
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property BillPostalCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBillPostalCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property BillChargeLimitColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBillChargeLimit
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property BillAttentionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBillAttention
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property BillTermsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBillTerms
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TaxExemptIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTaxExemptID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TermsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTerms
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property EnableOnlineLoginColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEnableOnlineLogin
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PasswordColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPassword
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LastLoginColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLastLogin
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PreferredEmployeeIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPreferredEmployeeID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PartsDiscountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPartsDiscount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LaborDiscountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLaborDiscount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property OtherDiscountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOtherDiscount
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+        Public Event CustomersMainRowChanging As CustomersMainRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+        Public Event CustomersMainRowChanged As CustomersMainRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+        Public Event CustomersMainRowDeleting As CustomersMainRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+        Public Event CustomersMainRowDeleted As CustomersMainRowChangeEventHandler
+        
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property ImageNameColumn() As Global.System.Data.DataColumn

@@ -1,21 +1,161 @@
-Option Strict Off
-Option Explicit On
-
 Partial Public Class CalvaTorDataSet
     Inherits Global.System.Data.DataSet
     
-    Public Delegate Sub ItemsMainRowChangeEventHandler(ByVal sender As Object, ByVal e As ItemsMainRowChangeEvent)
-    
-    Public Delegate Sub CustomersMainRowChangeEventHandler(ByVal sender As Object, ByVal e As CustomersMainRowChangeEvent)
-    
-    Public Delegate Sub EmployeesMainRowChangeEventHandler(ByVal sender As Object, ByVal e As EmployeesMainRowChangeEvent)
-    
-    Public Delegate Sub rptInvoiceAllqerFwoLRowChangeEventHandler(ByVal sender As Object, ByVal e As rptInvoiceAllqerFwoLRowChangeEvent)
-    
-    Public Delegate Sub rptSalesqerFwoLRowChangeEventHandler(ByVal sender As Object, ByVal e As rptSalesqerFwoLRowChangeEvent)
-    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
     Partial Public Class rptSalesqerFwoLRow
         Inherits Global.System.Data.DataRow
+        
+        Private tablerptSalesqerFwoL As rptSalesqerFwoLDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablerptSalesqerFwoL = CType(Me.Table,rptSalesqerFwoLDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tablerptSalesqerFwoL.IDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ID' in table 'rptSalesqerFwoL' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablerptSalesqerFwoL.IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property SalesDate() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tablerptSalesqerFwoL.SalesDateColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SalesDate' in table 'rptSalesqerFwoL' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablerptSalesqerFwoL.SalesDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Customer() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablerptSalesqerFwoL.CustomerColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Customer' in table 'rptSalesqerFwoL' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablerptSalesqerFwoL.CustomerColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ItemCode() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablerptSalesqerFwoL.ItemCodeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ItemCode' in table 'rptSalesqerFwoL' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablerptSalesqerFwoL.ItemCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Product() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablerptSalesqerFwoL.ProductColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Product' in table 'rptSalesqerFwoL' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablerptSalesqerFwoL.ProductColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Qty() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tablerptSalesqerFwoL.QtyColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Qty' in table 'rptSalesqerFwoL' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablerptSalesqerFwoL.QtyColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property PerItem() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablerptSalesqerFwoL.PerItemColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PerItem' in table 'rptSalesqerFwoL' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablerptSalesqerFwoL.PerItemColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property TTLPrice() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablerptSalesqerFwoL.TTLPriceColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'TTLPrice' in table 'rptSalesqerFwoL' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablerptSalesqerFwoL.TTLPriceColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property SalesPrice() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablerptSalesqerFwoL.SalesPriceColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SalesPrice' in table 'rptSalesqerFwoL' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablerptSalesqerFwoL.SalesPriceColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Tax1() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablerptSalesqerFwoL.Tax1Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Tax1' in table 'rptSalesqerFwoL' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablerptSalesqerFwoL.Tax1Column) = value
+            End Set
+        End Property
+        
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property Tax2() As Decimal
@@ -190,168 +330,4 @@ Partial Public Class CalvaTorDataSet
         End Sub
     End Class
     
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
-    Public Class ItemsMainRowChangeEvent
-        Inherits Global.System.EventArgs
-        
-        Private eventRow As ItemsMainRow
-        
-        Private eventAction As Global.System.Data.DataRowAction
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub New(ByVal row As ItemsMainRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property Row() As ItemsMainRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
-    
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
-    Public Class CustomersMainRowChangeEvent
-        Inherits Global.System.EventArgs
-        
-        Private eventRow As CustomersMainRow
-        
-        Private eventAction As Global.System.Data.DataRowAction
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub New(ByVal row As CustomersMainRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property Row() As CustomersMainRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
-    
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
-    Public Class EmployeesMainRowChangeEvent
-        Inherits Global.System.EventArgs
-        
-        Private eventRow As EmployeesMainRow
-        
-        Private eventAction As Global.System.Data.DataRowAction
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub New(ByVal row As EmployeesMainRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property Row() As EmployeesMainRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
-    
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
-    Public Class rptInvoiceAllqerFwoLRowChangeEvent
-        Inherits Global.System.EventArgs
-        
-        Private eventRow As rptInvoiceAllqerFwoLRow
-        
-        Private eventAction As Global.System.Data.DataRowAction
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub New(ByVal row As rptInvoiceAllqerFwoLRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property Row() As rptInvoiceAllqerFwoLRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
-    
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
-    Public Class rptSalesqerFwoLRowChangeEvent
-        Inherits Global.System.EventArgs
-        
-        Private eventRow As rptSalesqerFwoLRow
-        
-        Private eventAction As Global.System.Data.DataRowAction
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub New(ByVal row As rptSalesqerFwoLRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property Row() As rptSalesqerFwoLRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
 End Class

@@ -1,11 +1,122 @@
-Option Strict Off
-Option Explicit On
-
 Partial Public Class CalvaTorDataSet
     Inherits Global.System.Data.DataSet
     
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
     Partial Public Class rptInvoiceAllqerFwoLRow
         Inherits Global.System.Data.DataRow
+        
+        Private tablerptInvoiceAllqerFwoL As rptInvoiceAllqerFwoLDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablerptInvoiceAllqerFwoL = CType(Me.Table,rptInvoiceAllqerFwoLDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tablerptInvoiceAllqerFwoL.IDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ID' in table 'rptInvoiceAllqerFwoL' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablerptInvoiceAllqerFwoL.IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property DatePrinted() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tablerptInvoiceAllqerFwoL.DatePrintedColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DatePrinted' in table 'rptInvoiceAllqerFwoL' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablerptInvoiceAllqerFwoL.DatePrintedColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property BusinessName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablerptInvoiceAllqerFwoL.BusinessNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BusinessName' in table 'rptInvoiceAllqerFwoL' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablerptInvoiceAllqerFwoL.BusinessNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property BusinessStreet() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablerptInvoiceAllqerFwoL.BusinessStreetColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BusinessStreet' in table 'rptInvoiceAllqerFwoL' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablerptInvoiceAllqerFwoL.BusinessStreetColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property BusinessCityStatePostalCode() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablerptInvoiceAllqerFwoL.BusinessCityStatePostalCodeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BusinessCityStatePostalCode' in table 'rptInvoiceAllq"& _ 
+                            "erFwoL' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablerptInvoiceAllqerFwoL.BusinessCityStatePostalCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property BusinessPhoneFax() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablerptInvoiceAllqerFwoL.BusinessPhoneFaxColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BusinessPhoneFax' in table 'rptInvoiceAllqerFwoL' is DBN"& _ 
+                            "ull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablerptInvoiceAllqerFwoL.BusinessPhoneFaxColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property BusinessEmailAddress() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablerptInvoiceAllqerFwoL.BusinessEmailAddressColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BusinessEmailAddress' in table 'rptInvoiceAllqerFwoL' is"& _ 
+                            " DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablerptInvoiceAllqerFwoL.BusinessEmailAddressColumn) = value
+            End Set
+        End Property
+        
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property BusinessWebsite() As String
@@ -612,6 +723,96 @@ Partial Public Class CalvaTorDataSet
             Me(Me.tablerptInvoiceAllqerFwoL.Tax2NameColumn) = Global.System.Convert.DBNull
         End Sub
         
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsFooterNull() As Boolean
+            Return Me.IsNull(Me.tablerptInvoiceAllqerFwoL.FooterColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetFooterNull()
+            Me(Me.tablerptInvoiceAllqerFwoL.FooterColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsOrderNumberNull() As Boolean
+            Return Me.IsNull(Me.tablerptInvoiceAllqerFwoL.OrderNumberColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetOrderNumberNull()
+            Me(Me.tablerptInvoiceAllqerFwoL.OrderNumberColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsQtyNull() As Boolean
+            Return Me.IsNull(Me.tablerptInvoiceAllqerFwoL.QtyColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetQtyNull()
+            Me(Me.tablerptInvoiceAllqerFwoL.QtyColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsItemCodeNull() As Boolean
+            Return Me.IsNull(Me.tablerptInvoiceAllqerFwoL.ItemCodeColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetItemCodeNull()
+            Me(Me.tablerptInvoiceAllqerFwoL.ItemCodeColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsItemNameNull() As Boolean
+            Return Me.IsNull(Me.tablerptInvoiceAllqerFwoL.ItemNameColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetItemNameNull()
+            Me(Me.tablerptInvoiceAllqerFwoL.ItemNameColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsSinglePriceNull() As Boolean
+            Return Me.IsNull(Me.tablerptInvoiceAllqerFwoL.SinglePriceColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetSinglePriceNull()
+            Me(Me.tablerptInvoiceAllqerFwoL.SinglePriceColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsTotalPriceNull() As Boolean
+            Return Me.IsNull(Me.tablerptInvoiceAllqerFwoL.TotalPriceColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetTotalPriceNull()
+            Me(Me.tablerptInvoiceAllqerFwoL.TotalPriceColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsLogo1Null() As Boolean
+            Return Me.IsNull(Me.tablerptInvoiceAllqerFwoL.Logo1Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetLogo1Null()
+            Me(Me.tablerptInvoiceAllqerFwoL.Logo1Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsLogo2Null() As Boolean
+            Return Me.IsNull(Me.tablerptInvoiceAllqerFwoL.Logo2Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetLogo2Null()
+            Me(Me.tablerptInvoiceAllqerFwoL.Logo2Column) = Global.System.Convert.DBNull
+        End Sub
     End Class
     
 End Class

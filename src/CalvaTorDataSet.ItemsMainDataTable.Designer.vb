@@ -1,15 +1,590 @@
-Option Strict Off
-Option Explicit On
-
 Partial Public Class CalvaTorDataSet
     Inherits Global.System.Data.DataSet
     
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class ItemsMainDataTable
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
+        
+        Private columnID As Global.System.Data.DataColumn
+        
+        Private columnOnlineCustID As Global.System.Data.DataColumn
+        
+        Private columnItemCode As Global.System.Data.DataColumn
+        
+        Private columnItemType As Global.System.Data.DataColumn
+        
+        Private columnItemName As Global.System.Data.DataColumn
+        
+        Private columnBrand As Global.System.Data.DataColumn
+        
+        Private columnCategory As Global.System.Data.DataColumn
+        
+        Private columnSubCategory As Global.System.Data.DataColumn
+        
+        Private columnComments As Global.System.Data.DataColumn
+        
+        Private columnPrice As Global.System.Data.DataColumn
+        
+        Private columnNormalPrice As Global.System.Data.DataColumn
+        
+        Private columnSalePrice As Global.System.Data.DataColumn
+        
+        Private columnSaleStartDate As Global.System.Data.DataColumn
+        
+        Private columnSaleEndDate As Global.System.Data.DataColumn
+        
+        Private columnDisplayOnline As Global.System.Data.DataColumn
+        
+        Private columnMinQty As Global.System.Data.DataColumn
+        
+        Private columnMarkUp1Price As Global.System.Data.DataColumn
+        
+        Private columnMarkUp2Price As Global.System.Data.DataColumn
+        
+        Private columnMarkUp3Price As Global.System.Data.DataColumn
+        
+        Private columnMarkUp4Price As Global.System.Data.DataColumn
+        
+        Private columnMarkUp5Price As Global.System.Data.DataColumn
+        
+        Private columnQuantity As Global.System.Data.DataColumn
+        
+        Private columnStockLevel As Global.System.Data.DataColumn
+        
+        Private columnReorderQty As Global.System.Data.DataColumn
+        
+        Private columnVendorID As Global.System.Data.DataColumn
+        
+        Private columnSupplierID As Global.System.Data.DataColumn
+        
+        Private columnImageName As Global.System.Data.DataColumn
+        
+        Private columnAppliesToMake As Global.System.Data.DataColumn
+        
+        Private columnTax1 As Global.System.Data.DataColumn
+        
+        Private columnTax2 As Global.System.Data.DataColumn
+        
+        Private columnCoreCharge As Global.System.Data.DataColumn
+        
+        Private columnLoc1Shelf As Global.System.Data.DataColumn
+        
+        Private columnLoc1QtyOnHand As Global.System.Data.DataColumn
+        
+        Private columnLoc1QtyBackOrdered As Global.System.Data.DataColumn
+        
+        Private columnLoc2Shelf As Global.System.Data.DataColumn
+        
+        Private columnLoc2QtyOnHand As Global.System.Data.DataColumn
+        
+        Private columnLoc2QtyBackOrdered As Global.System.Data.DataColumn
+        
+        Private columnLoc3Shelf As Global.System.Data.DataColumn
+        
+        Private columnLoc3QtyOnHand As Global.System.Data.DataColumn
+        
+        Private columnLoc3QtyBackOrdered As Global.System.Data.DataColumn
+        
+        Private columnLoc4Shelf As Global.System.Data.DataColumn
+        
+        Private columnLoc4QtyOnHand As Global.System.Data.DataColumn
+        
+        Private columnLoc4QtyBackOrdered As Global.System.Data.DataColumn
+        
+        Private columnLoc5Shelf As Global.System.Data.DataColumn
+        
+        Private columnLoc5QtyOnHand As Global.System.Data.DataColumn
+        
+        Private columnLoc5QtyBackOrdered As Global.System.Data.DataColumn
+        
+        Private columnTotalQtyOh As Global.System.Data.DataColumn
+        
+        Private columnTotalQtyBo As Global.System.Data.DataColumn
+        
+        Private columnTotalBackOrdered As Global.System.Data.DataColumn
+        
+        Private columnLastPurchaseDate As Global.System.Data.DataColumn
+        
+        Private columnCost As Global.System.Data.DataColumn
+        
+        Private columnNotes As Global.System.Data.DataColumn
+        
+        Private columnEstimatedLaborHours As Global.System.Data.DataColumn
+        
+        Private columnAppointmentsSsColor As Global.System.Data.DataColumn
+        
+        Private columnAppID As Global.System.Data.DataColumn
+        
+        Private columnOnlineDuration As Global.System.Data.DataColumn
+        
+        Private columnUpload As Global.System.Data.DataColumn
+        
+        Private columnUploaded As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "ItemsMain"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property OnlineCustIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOnlineCustID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ItemCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnItemCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ItemTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnItemType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ItemNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnItemName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property BrandColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBrand
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CategoryColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCategory
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SubCategoryColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSubCategory
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CommentsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnComments
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PriceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPrice
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NormalPriceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNormalPrice
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SalePriceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSalePrice
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SaleStartDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSaleStartDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SaleEndDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSaleEndDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DisplayOnlineColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDisplayOnline
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property MinQtyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMinQty
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property MarkUp1PriceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMarkUp1Price
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property MarkUp2PriceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMarkUp2Price
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property MarkUp3PriceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMarkUp3Price
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property MarkUp4PriceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMarkUp4Price
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property MarkUp5PriceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMarkUp5Price
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property QuantityColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnQuantity
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property StockLevelColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStockLevel
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ReorderQtyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnReorderQty
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property VendorIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVendorID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SupplierIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSupplierID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ImageNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnImageName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property AppliesToMakeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAppliesToMake
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Tax1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTax1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Tax2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTax2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CoreChargeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCoreCharge
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Loc1ShelfColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLoc1Shelf
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Loc1QtyOnHandColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLoc1QtyOnHand
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Loc1QtyBackOrderedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLoc1QtyBackOrdered
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Loc2ShelfColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLoc2Shelf
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Loc2QtyOnHandColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLoc2QtyOnHand
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Loc2QtyBackOrderedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLoc2QtyBackOrdered
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Loc3ShelfColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLoc3Shelf
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Loc3QtyOnHandColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLoc3QtyOnHand
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Loc3QtyBackOrderedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLoc3QtyBackOrdered
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Loc4ShelfColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLoc4Shelf
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Loc4QtyOnHandColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLoc4QtyOnHand
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Loc4QtyBackOrderedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLoc4QtyBackOrdered
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Loc5ShelfColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLoc5Shelf
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Loc5QtyOnHandColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLoc5QtyOnHand
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Loc5QtyBackOrderedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLoc5QtyBackOrdered
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TotalQtyOhColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTotalQtyOh
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TotalQtyBoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTotalQtyBo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TotalBackOrderedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTotalBackOrdered
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LastPurchaseDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLastPurchaseDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CostColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCost
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NotesColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNotes
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property EstimatedLaborHoursColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEstimatedLaborHours
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property AppointmentsSsColorColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAppointmentsSsColor
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property AppIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAppID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property OnlineDurationColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOnlineDuration
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property UploadColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUpload
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property UploadedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUploaded
+            End Get
+        End Property
+        
+        '''<summary>
+        '''Occurs when the specified column value is changing.
+        '''</summary>
+        Public Event ItemsMainRowChanging As ItemsMainRowChangeEventHandler
+        
+        '''<summary>
+        '''Occurs when the specified column value has been changed.
+        '''</summary>
+        Public Event ItemsMainRowChanged As ItemsMainRowChangeEventHandler
+        
+        '''<summary>
+        '''Occurs when the row is being deleted.
+        '''</summary>
+        Public Event ItemsMainRowDeleting As ItemsMainRowChangeEventHandler
+        
+        '''<summary>
+        '''Occurs when the row has been deleted.
+        '''</summary>
+        Public Event ItemsMainRowDeleted As ItemsMainRowChangeEventHandler
+        
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.ComponentModel.Browsable(false)>  _
@@ -423,18 +998,6 @@ Partial Public Class CalvaTorDataSet
             xs.Add(dsSchema)
             Return type
         End Function
-    End Class
-    
-    '''<summary>
-    '''Represents the strongly named DataTable class.
-    '''</summary>
-    <Global.System.Serializable(),  _
-     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema"),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
-    Partial Public Class rptSalesqerFwoLDataTable
-        Inherits Global.System.Data.DataTable
-        Implements Global.System.Collections.IEnumerable
-        
     End Class
     
 End Class
