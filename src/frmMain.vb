@@ -6,7 +6,7 @@ Public Class frmMain
     Private strSQL, strAppType, strModuleToAccess, strSoftwareExpiredMessage As String
     Private strMultiUser As String
     Private intMultiUser As Int32
-    Private int1OMinuteCounter As Integer
+    Private int10MinuteCounter As Integer
 
     Public strOrderType As String
     Public booFoundCustomer As Boolean

@@ -27,7 +27,7 @@ Public Class frmOrdersPayInvoice
     Dim strCreditCardType, strOrderType As String
     Dim booProcessCreditCards As Boolean
     'Receivables
-    Dim dblCostPerItem, dblSalesPricePerIteem, dblTotalCost, dblTotalSalesPrice As Double
+    Dim dblCostPerItem, dblTotalCost, dblTotalSalesPrice As Double
     Dim dblTotalTax1Charged, dblTotalTax2Charged As Double
     Dim dblCreditCardAmount, dblCashAmount, dblCheckAmount As Double
 
@@ -82,15 +82,15 @@ Public Class frmOrdersPayInvoice
     ''' Val, which turns such text into 0.
     ''' </summary>
     Private Sub ValidateAmountTendered()
-        Dim dblAmoundTendered As Double
+        Dim dblAmountTendered As Double
         ' The flag starts as passed, and only the short-payment branch clears it.
         booPassAmtTenderedValidation = True
-        dblAmoundTendered = CDbl(txtAmountTendered.Text)
+        dblAmountTendered = CDbl(txtAmountTendered.Text)
         ' The box is rewritten with two decimals, so 20 becomes "20.00".
-        txtAmountTendered.Text = FormatNumber(dblAmoundTendered, 2)
+        txtAmountTendered.Text = FormatNumber(dblAmountTendered, 2)
         'Validates that amount tendered >= Amt due
 
-        If dblAmoundTendered < CDbl(txtAmountDue.Text) Then
+        If dblAmountTendered < CDbl(txtAmountDue.Text) Then
             booPassAmtTenderedValidation = False
             booAllowPartialPayment = False
             MsgBox("Amount tendered must be greater than or equal to Amt Due.", MsgBoxStyle.Information, "")

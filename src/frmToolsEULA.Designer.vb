@@ -24,28 +24,28 @@ Partial Class frmToolsEULA
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmToolsEULA))
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
-        Me.txtReturnPolicy = New System.Windows.Forms.TextBox()
+        Me.txtEULA = New System.Windows.Forms.TextBox()
         Me.btnClose = New System.Windows.Forms.Button()
         Me.GroupBox1.SuspendLayout()
         Me.SuspendLayout()
         '
         'GroupBox1
         '
-        Me.GroupBox1.Controls.Add(Me.txtReturnPolicy)
+        Me.GroupBox1.Controls.Add(Me.txtEULA)
         Me.GroupBox1.Location = New System.Drawing.Point(12, 12)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(457, 345)
         Me.GroupBox1.TabIndex = 18
         Me.GroupBox1.TabStop = False
         '
-        'txtReturnPolicy
+        'txtEULA
         '
-        Me.txtReturnPolicy.Location = New System.Drawing.Point(15, 19)
-        Me.txtReturnPolicy.Multiline = True
-        Me.txtReturnPolicy.Name = "txtReturnPolicy"
-        Me.txtReturnPolicy.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
-        Me.txtReturnPolicy.Size = New System.Drawing.Size(436, 311)
-        Me.txtReturnPolicy.TabIndex = 0
+        Me.txtEULA.Location = New System.Drawing.Point(15, 19)
+        Me.txtEULA.Multiline = True
+        Me.txtEULA.Name = "txtEULA"
+        Me.txtEULA.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.txtEULA.Size = New System.Drawing.Size(436, 311)
+        Me.txtEULA.TabIndex = 0
         '
         'btnClose
         '
@@ -82,6 +82,6 @@ Partial Class frmToolsEULA
 
     End Sub
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
-    Friend WithEvents txtReturnPolicy As System.Windows.Forms.TextBox
+    Friend WithEvents txtEULA As System.Windows.Forms.TextBox
     Friend WithEvents btnClose As System.Windows.Forms.Button
 End Class

@@ -67,12 +67,12 @@ Module modUtils
         Try
             Dim cmdreader As OleDb.OleDbDataReader
             Dim ThisConnection As New OleDb.OleDbConnection
-            Dim strReadCustomersTable1 As String = "Select ID from SuppliersMain where CompanyName=?"
+            Dim strReadSupplierTable1 As String = "Select ID from SuppliersMain where CompanyName=?"
             ThisConnection = New OleDb.OleDbConnection(strPublicConnectionString)
             ThisConnection.Open()
-            Dim getcust As New OleDb.OleDbCommand(strReadCustomersTable1, ThisConnection)
-            getcust.Parameters.AddWithValue("@CompanyName", "" & SupplierName)
-            cmdreader = getcust.ExecuteReader()
+            Dim getsupp1 As New OleDb.OleDbCommand(strReadSupplierTable1, ThisConnection)
+            getsupp1.Parameters.AddWithValue("@CompanyName", "" & SupplierName)
+            cmdreader = getsupp1.ExecuteReader()
             If cmdreader.Read Then
                 GetSupplierID = cmdreader("ID")
             End If
@@ -438,11 +438,11 @@ Module modUtils
     ''' </summary>
     Public Function SaveTextToFile(ByVal strData As String, ByVal FullPath As String, Optional ByVal ErrInfo As String = "") As Boolean
         Dim bAns As Boolean = False
-        Dim objReader As IO.StreamWriter
+        Dim objWriter As IO.StreamWriter
         Try
-            objReader = New IO.StreamWriter(FullPath)
-            objReader.Write(strData)
-            objReader.Close()
+            objWriter = New IO.StreamWriter(FullPath)
+            objWriter.Write(strData)
+            objWriter.Close()
             bAns = True
         Catch Ex As Exception
             ErrInfo = Ex.Message
@@ -462,12 +462,12 @@ Module modUtils
         Try
             Dim cmdreader As OleDb.OleDbDataReader
             Dim ThisConnection As New OleDb.OleDbConnection
-            Dim strReadCustomersTable1 As String = "Select ID, Loc1QtyOnHand, Loc2QtyOnHand, Loc3QtyOnHand, Loc4QtyOnHand, Loc5QtyOnHand from ItemsMain where ItemCode=? and ItemType='Parts' "
+            Dim strReadItemsTable1 As String = "Select ID, Loc1QtyOnHand, Loc2QtyOnHand, Loc3QtyOnHand, Loc4QtyOnHand, Loc5QtyOnHand from ItemsMain where ItemCode=? and ItemType='Parts' "
             ThisConnection = New OleDb.OleDbConnection(strPublicConnectionString)
             ThisConnection.Open()
-            Dim getcust As New OleDb.OleDbCommand(strReadCustomersTable1, ThisConnection)
-            getcust.Parameters.AddWithValue("@ItemCode", "" & ItemCode)
-            cmdreader = getcust.ExecuteReader()
+            Dim getitem1 As New OleDb.OleDbCommand(strReadItemsTable1, ThisConnection)
+            getitem1.Parameters.AddWithValue("@ItemCode", "" & ItemCode)
+            cmdreader = getitem1.ExecuteReader()
             If cmdreader.Read Then
                 If PartLocation = 1 Then
                     GetLocationPartQty = Val("" & cmdreader("Loc1QtyOnHand"))
@@ -947,13 +947,13 @@ Module modUtils
         ValidateForDuplicates = True
         Try
             Dim ThisConnection As New OleDb.OleDbConnection
-            Dim strSelectcust As String = "SELECT ID, " & ValidateItemField & " FROM " & ValidateItemTable & " where AppID LIKE ? and ItemCode=? "
+            Dim strSelectItem As String = "SELECT ID, " & ValidateItemField & " FROM " & ValidateItemTable & " where AppID LIKE ? and ItemCode=? "
             ThisConnection = New OleDb.OleDbConnection(strPublicConnectionString)
             ThisConnection.Open()
-            Dim selectcust1 As New OleDb.OleDbCommand(strSelectcust, ThisConnection)
-            selectcust1.Parameters.AddWithValue("@AppID", "%" & strPublicAppID & "%")
-            selectcust1.Parameters.AddWithValue("@ItemCode", "" & ValidateItemData)
-            Dim cmdreader As OleDb.OleDbDataReader = selectcust1.ExecuteReader
+            Dim selectitem1 As New OleDb.OleDbCommand(strSelectItem, ThisConnection)
+            selectitem1.Parameters.AddWithValue("@AppID", "%" & strPublicAppID & "%")
+            selectitem1.Parameters.AddWithValue("@ItemCode", "" & ValidateItemData)
+            Dim cmdreader As OleDb.OleDbDataReader = selectitem1.ExecuteReader
             If cmdreader.Read Then 'Validation failed.
                 ValidateForDuplicates = False
             End If

@@ -1,6 +1,0 @@
-Public Class frmToolslActivationManual
-
-    Private Sub frmToolslActivationManual_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-
-    End Sub
-End Class
