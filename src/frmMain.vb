@@ -154,7 +154,6 @@ Public Class frmMain
             Try
                 con = New OleDbConnection
                 con = New OleDbConnection(strPublicConnectionString)
-                cmd = New OleDbCommand(strSQL, con)
                 con.Open()
                 strSQL = "DELETE from LiveLogins where LoginID=? and AppID LIKE ?"
                 cmd = New OleDbCommand(strSQL, con)
@@ -659,7 +658,6 @@ Public Class frmMain
     ''' distinct non-inventoried part found on orders.
     ''' </summary>
     Private Sub PopulatePartNameTempTable()
-        strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod.Name
         strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod.Name
         Dim cmd, cmd2 As OleDbCommand
         Dim con, con2 As OleDbConnection

@@ -245,7 +245,7 @@ Public Class frmOrdersPayInvoice
 
                 ' Positional mapping: dblSubTotal becomes TotalAmount, dblTotal becomes
                 ' TotalAmountWithTax, and dblSalesPrice is passed in the GrossProfit slot.
-                WriteSalesMain(CInt(dr("CustomerID")), CInt(dr("ID")), intEmployeeID1, 0, CInt(dr("VehicleID")), CDbl(GetTotalLaborHours(frmMain.intOrderID)), CDbl(0), strPaymentType, Val("" & dr("TotalTax1")), Val("" & dr("TotalTax2")), dblSubTotal, dblTotal, strCreditCardType, dblCreditCardAmount, dblCashAmount, dblCheckAmount, dblSalesPrice, dblNetProfit, strOrderType, modPublicVars.strPublicAppID, txtComments.Text)
+                WriteSalesMain(CInt(dr("CustomerID")), CInt(dr("ID")), intEmployeeID1, 0, CInt(dr("VehicleID")), CDbl(GetTotalLaborHours(frmMain.intOrderID)), 0, strPaymentType, Val("" & dr("TotalTax1")), Val("" & dr("TotalTax2")), dblSubTotal, dblTotal, strCreditCardType, dblCreditCardAmount, dblCashAmount, dblCheckAmount, dblSalesPrice, dblNetProfit, strOrderType, modPublicVars.strPublicAppID, txtComments.Text)
                 WriteSalesItems()
 
                 modUtils.GetMainID("EstimatesInvoicesMain", "BusinessName")
@@ -730,7 +730,6 @@ Public Class frmOrdersPayInvoice
         Try
             strSQL = "DELETE FROM ReceivablesTmpPartialPaymenting"
             cn = New OleDbConnection(strPublicConnectionString)
-            cmd = New OleDbCommand(strSQL, cn)
             cn.Open()
             cmd = New OleDbCommand(strSQL, cn)
             cmd.ExecuteNonQuery()

@@ -34,10 +34,6 @@ Public Class frmRptEstimatesInvoicesold
 
 		Me.CancelButton = btnClose
 
-		strPublicProcedureName = System.Reflection.MethodInfo.GetCurrentMethod.Name()
-
-		Me.CancelButton = btnClose
-
 		Try
 
 			' Fill opens the connection itself and closes it again, since it is passed in closed.

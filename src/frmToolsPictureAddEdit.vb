@@ -38,7 +38,6 @@ Public Class frmToolsPictureAddEdit
 
     Private Sub btnFindPicture_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFindPicture.Click
         Dim ImageOpen As New OpenFileDialog
-        Dim file As String = ""
         Dim fullfile As String
         With ImageOpen
             .Filter = "Supported Images|*.bmp;*.jpg|" + _
@@ -53,10 +52,9 @@ Public Class frmToolsPictureAddEdit
                 .Dispose()
                 Exit Sub
             End If
-            file = Path.GetFileName(.FileName)
             ' Only the bare file name is kept, so later loads expect the file inside
             ' PictureFolder.
-            strImageName = file
+            strImageName = Path.GetFileName(.FileName)
             fullfile = .FileName
             .Dispose()
         End With

@@ -13,7 +13,6 @@ Public Class frmToolsSelectAccessDatabase
     Private Sub btnFind_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFind.Click
         Dim OFD As New OpenFileDialog
         Dim strSelectedDBFileAndPath As String = ""
-        Dim ofdFile As String
 
 
         With OFD
@@ -24,8 +23,7 @@ Public Class frmToolsSelectAccessDatabase
             .InitialDirectory = "C:\CalvaTor\db"
             .ShowDialog()
             ' If the dialog is cancelled, FileName stays empty, and the path box keeps its text.
-            ofdFile = IO.Path.GetFileName(.FileName)
-            strDBName = ofdFile
+            strDBName = IO.Path.GetFileName(.FileName)
             strSelectedDBFileAndPath = .FileName
             .Dispose()
         End With

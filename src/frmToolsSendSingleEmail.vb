@@ -31,18 +31,12 @@ Public Class frmToolsSendSingleEmail
             mm.To.Add(New MailAddress(txtEmailAddress.Text)) 'Add the recipient.
             mm.From = New MailAddress(EmailAddress) 'Specify the sender. 
 
-            Dim myVersion As System.Diagnostics.FileVersionInfo = _
-             System.Diagnostics.FileVersionInfo.GetVersionInfo( _
-             System.Reflection.Assembly.GetExecutingAssembly.Location)
-
             'Set the rest of the mail message values - subject and 
             'textbody
             mm.Subject = txtSubject.Text
             mm.Body = txtMessage.Text
 
-            myVersion = Nothing
-
-            mm.IsBodyHtml = CBool("False")
+            mm.IsBodyHtml = False
 
             'Send the mail message through the smtp server.
             smtp.Host = SMTPHost

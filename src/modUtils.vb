@@ -184,7 +184,6 @@ Module modUtils
             Dim ThisConnection As New OleDb.OleDbConnection
             Dim strDropTable As String = "DROP TABLE " & TableName
             ThisConnection = New OleDb.OleDbConnection(strPublicConnectionString)
-            ThisCommand = New OleDb.OleDbCommand(strDropTable, ThisConnection)
             ThisConnection.Open()
             ThisCommand = New OleDb.OleDbCommand(strDropTable, ThisConnection)
             ThisCommand.ExecuteNonQuery()
@@ -980,8 +979,7 @@ Module modUtils
             objFilestream.Close()
         Catch Ex As Exception
             strPublicProcedureName = System.Reflection.MethodBase.GetCurrentMethod().Name
-            Dim strErr As String = strPublicProcedureName & ": " & Ex.Message & " "
-            MsgBox(strErr)
+            MsgBox(strPublicProcedureName & ": " & Ex.Message & " ")
         End Try
     End Sub
 
